@@ -1,0 +1,6 @@
+Partial Class MELRETIX
+
+    Private Sub InitializeComponentPart4()
+    End Sub
+
+End Class

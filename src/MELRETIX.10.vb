@@ -363,7 +363,7 @@ err_abort:
 
 #End Region
 
-    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         ' Die Einstellungen werden gespeichert
         My.Settings.DefaultPort = txtPcPort.Text
@@ -427,7 +427,7 @@ err_abort:
         If Val(rx38.Text) < 4294900000 And Val(rx38.Text) >= 0 Then
             Dim m As Object
             m = Val(rx38.Text)
-            m = power_ons
+            power_ons = m
 
             If power_ons = last_power_ons + 1 Then
                 Timer_Zwischenspeichern.Enabled = True
@@ -473,10 +473,15 @@ err_abort:
 
 #Region "MELRETIX_komm"
     Public Function MELRETIX_Set_Sollwert(wert As Long) As Long
-
+        ' 0 when the setpoint cannot be sent; percent times 30 as cmd_activate sends it
+        If MSCommPC.IsOpen = False Then Return 0
+        MSCommPC.Write("SOLL=" & wert * 30 & vbCr)
+        Return 1
     End Function
     Public Function MELRETIX_Get_Istwert() As Long
-
+        ' -99 while there is no connection to the board
+        If Timer_Variablenanforderung.Enabled = False Or txt_rx(27).Text = "" Then Return -99
+        Return Val(txt_rx(27).Text)
     End Function
 
 #End Region

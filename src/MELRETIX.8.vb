@@ -525,7 +525,7 @@ ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
 
     Private Sub txtPcPort_TextChanged( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles txtPcPort.TextChanged
         Dim i As Integer
 
         ' Leaves uart_rx_pc_var_string with 201 empty elements, indices 0 to 200.
@@ -548,7 +548,7 @@ ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
         ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles cmdindateischreiben.Click
         ' If neither path option is checked, only these two flags change and nothing is written.
-        in_datei_schreiben_button_pushed = 1
+        write_to_file_pushed = True
         enable_speichern_in_file = 0
         If opt_speicherpfad0.Checked = True Then write_to_file()
         ' The file server path is only written when the directory can be reached; otherwise the

@@ -15,8 +15,7 @@ Partial Public Class MELRETIX
 
     ''' <summary>
     ''' This Integer and the Boolean enable_speichern_in_file below are separate fields. Setting one
-    ''' leaves the other unchanged. The same holds for in_datei_schreiben_button_pushed and
-    ''' write_to_file_pushed.
+    ''' leaves the other unchanged.
     ''' </summary>
     Private speichern_in_file_enabled As Integer
     Private in_datei_schreiben_button_pushed As Boolean

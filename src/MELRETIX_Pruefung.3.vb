@@ -34,6 +34,8 @@ Partial Public Class MELRETIX_Pruefung
     End Sub
 
     Private Sub MSCommTorque_DataReceive_Clear()
+        rx_drehmoment_internal = ""
+        rx_drehmoment = ""
     End Sub
 
     'Öffnen oder Schließen des Kommunikations-Ports
@@ -50,14 +52,14 @@ Partial Public Class MELRETIX_Pruefung
     ''' SerialPort raises this event on a worker thread, not the UI thread. A failed ReadLine is
     ''' swallowed and adds nothing.
     ''' </summary>
-    Private Sub MSCommTorque_DataReceived(sender As Object, e As SerialDataReceivedEventArgs)
+    Private Sub MSCommTorque_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles MSCommTorque.DataReceived
 
         Try
             rx_drehmoment_internal = rx_drehmoment_internal & MSCommTorque.ReadLine()
         Catch ex As Exception
         End Try
 
-        If Convert.ToString(InStr(Chr(13), rx_drehmoment_internal)) = "0" Then
+        If Convert.ToString(InStr(rx_drehmoment_internal, Chr(13))) <> "0" Then
             rx_drehmoment_internal = rx_drehmoment_internal.Replace(Chr(13), "")
             ' CR and all spaces are stripped so that Val in KraftMessen sees a bare number.
             rx_drehmoment_internal = rx_drehmoment_internal.Replace(" ", "")
@@ -181,6 +183,7 @@ Partial Public Class MELRETIX_Pruefung
             If KraftMessTimerCount > 30 Then
                 Exit Function
             End If
+            Application.DoEvents()
 
         Loop Until rx_drehmoment <> ""
 

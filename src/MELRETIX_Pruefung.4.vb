@@ -40,7 +40,7 @@ Partial Public Class MELRETIX_Pruefung
         ReadPruefdatensaetzeInfo(Path_Pruefdatensaetze_Lokal + "\Pruefdatensaetze.info")
         Init = 1
     End Function
-    Private Sub AMS_Prüfung_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub AMS_Prüfung_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' Versuch den Server zu erreichen
         If Check_Fileserver() = 0 Then
             Info("Fehler - KEIN NETZWERK !!!", "(" & Path_Auftraege_Fileserver & ")")
@@ -219,7 +219,7 @@ Partial Public Class MELRETIX_Pruefung
         Step1_Ausfuehren = 1
         Step1.BackColor = Grün.BackColor
     End Function
-    Private Sub Step1_Click(sender As Object, e As EventArgs)
+    Private Sub Step1_Click(sender As Object, e As EventArgs) Handles Step1.Click
         Step1_Ausfuehren()
 
     End Sub
@@ -237,7 +237,7 @@ Partial Public Class MELRETIX_Pruefung
         Step2_Ausfuehren = 1
         Step2.BackColor = Grün.BackColor
     End Function
-    Private Sub Step2_Click(sender As Object, e As EventArgs)
+    Private Sub Step2_Click(sender As Object, e As EventArgs) Handles Step2.Click
         Step2_Ausfuehren()
 
     End Sub
@@ -320,7 +320,7 @@ Partial Public Class MELRETIX_Pruefung
         Kraftmessung_bei_fahrt_nach_oben = 1
 
     End Function
-    Private Sub Step3_Click(sender As Object, e As EventArgs)
+    Private Sub Step3_Click(sender As Object, e As EventArgs) Handles Step3.Click
         Kraftmessung_bei_fahrt_nach_oben()
         Step3.BackColor = Grün.BackColor
 
@@ -394,7 +394,7 @@ Partial Public Class MELRETIX_Pruefung
         PleaseWaitOff()
         Kraftmessung_bei_fahrt_nach_unten = 1
     End Function
-    Private Sub Step4_Click(sender As Object, e As EventArgs)
+    Private Sub Step4_Click(sender As Object, e As EventArgs) Handles Step4.Click
         Kraftmessung_bei_fahrt_nach_unten()
         Step4.BackColor = Grün.BackColor
 
@@ -414,7 +414,7 @@ Partial Public Class MELRETIX_Pruefung
         Step5.BackColor = Grün.BackColor
 
     End Function
-    Private Sub Step5_Click(sender As Object, e As EventArgs)
+    Private Sub Step5_Click(sender As Object, e As EventArgs) Handles Step5.Click
         Step5_Ausfuehren()
 
 
@@ -526,22 +526,35 @@ Partial Public Class MELRETIX_Pruefung
         ButtonEinlaufen.BackColor = Grau.BackColor
 
     End Function
-    Private Sub BemerkungenSpeichern_Click(sender As Object, e As EventArgs)
-
+    Private Sub BemerkungenSpeichern_Click(sender As Object, e As EventArgs) Handles BemerkungenSpeichern.Click
+        ' The remarks go into the report that Step 6 wrote last (shown in ProtokollFileName).
+        If ProtokollFileName.Text = "" Then
+            Info("Prüfprotokoll", "nicht vorhanden!!!")
+            Exit Sub
+        End If
+        FileAppend(Path_Erzeugte_Datensaetze + "\" + ProtokollFileName.Text, "     Bemerkungen: " & Bemerkungen.Text)
     End Sub
-    Private Sub Step6_Click(sender As Object, e As EventArgs)
+    Private Sub Step6_Click(sender As Object, e As EventArgs) Handles Step6.Click
         Step6_Ausfuehren()
 
     End Sub
 
 
-    Private Sub AMS_Prüfung_Load(sender As Object, e As EventArgs)
+    Private Sub AMS_Prüfung_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The service window drives the actuator; its start-up runs once, then it stays hidden.
+        My.Forms.MELRETIX.Show()
+        My.Forms.MELRETIX.Hide()
         Init()
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' This one counter is shared by every waiting loop. Each loop resets it before it waits.
         Timer100ms = Timer100ms + 1
+        KraftMessTimerCount = KraftMessTimerCount + 1
+    End Sub
+    Private Sub IstWertTimer_Tick(sender As Object, e As EventArgs) Handles IstWertTimer.Tick
+        Timer1_counter = Timer1_counter + 1
+        Timer1_Timeout = Timer1_Timeout + 1
     End Sub
     Private Sub Stromwert_MinusMinus()
         Dim Stromwert As Double
@@ -562,7 +575,7 @@ Partial Public Class MELRETIX_Pruefung
         Stromkalibrierwert.Text = Str(Stromwert)
 
     End Sub
-    Private Sub BtnMinusMinus_Click(sender As Object, e As EventArgs)
+    Private Sub BtnMinusMinus_Click(sender As Object, e As EventArgs) Handles BtnMinusMinus.Click
         Stromwert_MinusMinus()
     End Sub
     Private Sub Stromwert_Minus()
@@ -580,7 +593,7 @@ Partial Public Class MELRETIX_Pruefung
         Stromkalibrierwert.Text = Str(Stromwert)
 
     End Sub
-    Private Sub BtnMinus_Click(sender As Object, e As EventArgs)
+    Private Sub BtnMinus_Click(sender As Object, e As EventArgs) Handles BtnMinus.Click
         Stromwert_Minus()
     End Sub
     Private Sub Stromwert_Plus()
@@ -598,7 +611,7 @@ Partial Public Class MELRETIX_Pruefung
         Stromkalibrierwert.Text = Str(Stromwert)
 
     End Sub
-    Private Sub BtnPlus_Click(sender As Object, e As EventArgs)
+    Private Sub BtnPlus_Click(sender As Object, e As EventArgs) Handles BtnPlus.Click
         Stromwert_Plus()
     End Sub
     Private Sub Stromwert_PlusPlus()
@@ -617,16 +630,16 @@ Partial Public Class MELRETIX_Pruefung
 
     End Sub
 
-    Private Sub BtnPlusPlus_Click(sender As Object, e As EventArgs)
+    Private Sub BtnPlusPlus_Click(sender As Object, e As EventArgs) Handles BtnPlusPlus.Click
         Stromwert_PlusPlus()
     End Sub
-    Private Sub Abbruch_Click(sender As Object, e As EventArgs)
+    Private Sub Abbruch_Click(sender As Object, e As EventArgs) Handles Abbruch.Click
         ' The running loops see the flag only at their next DoEvents poll.
         SetAbbruchFlag()
         BitteWarten.Visible = False
     End Sub
 
-    Private Sub OkButton_Click(sender As Object, e As EventArgs)
+    Private Sub OkButton_Click(sender As Object, e As EventArgs) Handles OkButton.Click
         OKFlag = True
     End Sub
     Private Function Automatisch_Kalibrieren() As Long
@@ -778,7 +791,7 @@ Partial Public Class MELRETIX_Pruefung
             Info("Fehler!", "Kraft nicht korrekt!")
         End If
     End Function
-    Private Sub BtnAutomatischKalibrieren_Click(sender As Object, e As EventArgs)
+    Private Sub BtnAutomatischKalibrieren_Click(sender As Object, e As EventArgs) Handles BtnAutomatischKalibrieren.Click
 
 
         ' Solwerte einlesen
@@ -859,12 +872,12 @@ Partial Public Class MELRETIX_Pruefung
         Einlaufen = 1
         ButtonEinlaufen.BackColor = Grün.BackColor
     End Function
-    Private Sub ButtonEinlaufen_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonEinlaufen_Click(sender As Object, e As EventArgs) Handles ButtonEinlaufen.Click
         Einlaufen()
 
     End Sub
 
-    Private Sub VollautomatischeInbetriebnahme_Click(sender As Object, e As EventArgs)
+    Private Sub VollautomatischeInbetriebnahme_Click(sender As Object, e As EventArgs) Handles VollautomatischeInbetriebnahme.Click
         ClearAbbruchFlag()
 
 
@@ -909,13 +922,14 @@ Partial Public Class MELRETIX_Pruefung
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         OKFlag = True
 
         AllesOK.Visible = False
 
     End Sub
-    Private Sub FormOpen_Click(sender As Object, e As EventArgs)
+    Private Sub FormOpen_Click(sender As Object, e As EventArgs) Handles FormOpen.Click
+        My.Forms.MELRETIX.Show()
     End Sub
 
 

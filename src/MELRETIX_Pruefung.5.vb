@@ -52,6 +52,11 @@ Partial Public Class MELRETIX_Pruefung
     End Sub
     Private Sub AuftraegeInTabelle()
         Dim ua As Long
+        ' One row per order in the sorted order of the arrays, so a row's index is its array index.
+        AuswahlGrid.Rows.Clear()
+        For ua = 0 To array_anzahl - 1
+            AuswahlGrid.Rows.Add(ua + 1, Betriebsauftragsnummer_array(ua), Seriennummer_array(ua), Artikelbeschreibung_array(ua), Artikelnummer_array(ua), Auftragsnummer_array(ua), Position_array(ua), Pruefprogrammnummer_array(ua))
+        Next
     End Sub
     ''' <summary>
     ''' Reads one file of "Key = Value" lines into the next free slot. Keys are compared after
@@ -356,7 +361,7 @@ Partial Public Class MELRETIX_Pruefung
         End If
     End Function
 
-    Private Sub AuftragAuswaehlen_Click(sender As Object, e As EventArgs)
+    Private Sub AuftragAuswaehlen_Click(sender As Object, e As EventArgs) Handles AuftragAuswaehlen.Click
         ' Stations sharing the server folder get no selection while the file exists.
         If CheckIfServerIsLocked() Then
             Info("Bitte später", "Nochmal probieren...")
@@ -380,12 +385,24 @@ Partial Public Class MELRETIX_Pruefung
         SCANAuftragsnummer.Focus()
     End Sub
 
-    Private Sub PA_Abbruch_Click(sender As Object, e As EventArgs)
-
+    Private Sub PA_Abbruch_Click(sender As Object, e As EventArgs) Handles PA_Abbruch.Click
+        AuftragsAuswahl.Visible = False
+        UnLockFileServer()
     End Sub
 
-    Private Sub AuswahlGrid_Click(sender As Object, e As EventArgs)
-
+    Private Sub AuswahlGrid_Click(sender As Object, e As EventArgs) Handles AuswahlGrid.Click
+        Dim ua As Long
+        If AuswahlGrid.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
+        ua = AuswahlGrid.CurrentRow.Index
+        L_Nr.Text = Trim(Str(ua + 1))
+        L_SNR.Text = Trim(Str(Seriennummer_array(ua)))
+        L_Beschreibung.Text = Artikelbeschreibung_array(ua)
+        L_ArtNr.Text = Trim(Str(Artikelnummer_array(ua)))
+        L_Auftr.Text = Trim(Str(Auftragsnummer_array(ua)))
+        L_Pos.Text = Trim(Str(Position_array(ua)))
+        L_PN.Text = Trim(Str(Pruefprogrammnummer_array(ua)))
     End Sub
 
     Private Sub AuswahlGrid_Loeschen()
@@ -398,12 +415,24 @@ Partial Public Class MELRETIX_Pruefung
         L_PN.Text = ""
     End Sub
 
-    Private Sub PA_OK_Click(sender As Object, e As EventArgs)
-
+    Private Sub PA_OK_Click(sender As Object, e As EventArgs) Handles PA_OK.Click
+        Dim Dateiname As String
+        ' The order chosen in the table (L_SNR) becomes the station's one local order; an order
+        ' still held is handed back first.
+        If L_SNR.Text = "" Then
+            Exit Sub
+        End If
+        Dateiname = "PA_" + L_SNR.Text + ".info"
+        LokalenPruefauftragAufServerVerschieben(False)
+        My.Computer.FileSystem.MoveFile(Path_Pruefauftraege_Aktiv + "\" + Dateiname, Path_Pruefauftrag_Lokal + "\" + Dateiname)
+        PruefprogrammauswahlLoeschen()
+        LokaleAuftragsdateiEinlesen(Path_Pruefauftrag_Lokal + "\" + Dateiname)
+        AuftragsAuswahl.Visible = False
+        UnLockFileServer()
     End Sub
 
 
-    Private Sub AuftragZurückgeben_Click(sender As Object, e As EventArgs)
+    Private Sub AuftragZurückgeben_Click(sender As Object, e As EventArgs) Handles AuftragZurückgeben.Click
         LokalenPruefauftragAufServerVerschieben(False)
     End Sub
 
@@ -424,19 +453,22 @@ Partial Public Class MELRETIX_Pruefung
         AuftraegeInTabelle()
     End Sub
 
-    Private Sub SCANAuftragsnummer_KeyDown(sender As Object, e As KeyEventArgs)
-
+    Private Sub SCANAuftragsnummer_KeyDown(sender As Object, e As KeyEventArgs) Handles SCANAuftragsnummer.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            TabelleKomplettDarstellen()
+        End If
     End Sub
 
-    Private Sub PDAuswahl_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub PDAuswahl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles PDAuswahl.SelectedIndexChanged
         ' This is the same conversion as when reading current_pd.info. The choice is saved at
         ' once, so it survives a restart.
         PrüfdatensatzNummer.Text = Str(Val(PDAuswahl.Text))
         PruefprogrammauswahlSpeichern()
     End Sub
 
-    Private Sub CLRAuftragsnummer_Click(sender As Object, e As EventArgs)
-
+    Private Sub CLRAuftragsnummer_Click(sender As Object, e As EventArgs) Handles CLRAuftragsnummer.Click
+        SCANAuftragsnummer.Text = ""
+        TabelleKomplettDarstellen()
     End Sub
 
     Private Sub Unlock_Click(sender As Object, e As EventArgs) Handles Unlock.Click
@@ -444,12 +476,13 @@ Partial Public Class MELRETIX_Pruefung
         UnLockFileServer()
     End Sub
 
-    Private Sub Anfahren_Click(sender As Object, e As EventArgs)
-
+    Private Sub Anfahren_Click(sender As Object, e As EventArgs) Handles Anfahren.Click
+        ClearAbbruchFlag()
+        SendeDigitalenSollwertUndWarte(Val(Position.Text))
     End Sub
 
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles DelayTimer.Tick
         TimerFlag = True
     End Sub
 

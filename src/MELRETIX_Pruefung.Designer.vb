@@ -120,10 +120,20 @@ Partial Class MELRETIX_Pruefung
         Me.Label29 = New System.Windows.Forms.Label()
         Me.PA_Abbruch = New System.Windows.Forms.Button()
         Me.PA_OK = New System.Windows.Forms.Button()
+        Me.AuswahlGrid = New System.Windows.Forms.DataGridView()
+        Me.GridNr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridBetrAuftr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridSNR = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridBeschreibung = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridArtNr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridAuftr = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridPos = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridPN = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.InfoBox.SuspendLayout()
         Me.BitteWarten.SuspendLayout()
         Me.AllesOK.SuspendLayout()
         Me.AuftragsAuswahl.SuspendLayout()
+        CType(Me.AuswahlGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Grau
@@ -739,13 +749,11 @@ Partial Class MELRETIX_Pruefung
         'InfoBox
         '
         Me.InfoBox.BackColor = System.Drawing.Color.DarkOrange
-        Me.InfoBox.Controls.Add(Me.BitteWarten)
         Me.InfoBox.Controls.Add(Me.InfoBoxText2)
         Me.InfoBox.Controls.Add(Me.Label18)
         Me.InfoBox.Controls.Add(Me.Label23)
         Me.InfoBox.Controls.Add(Me.InfoBoxText)
         Me.InfoBox.Controls.Add(Me.OkButton)
-        Me.InfoBox.Controls.Add(Me.AllesOK)
         Me.InfoBox.Location = New System.Drawing.Point(1042, 12)
         Me.InfoBox.Name = "InfoBox"
         Me.InfoBox.Size = New System.Drawing.Size(1046, 775)
@@ -961,6 +969,10 @@ Partial Class MELRETIX_Pruefung
         Me.BemerkungenSpeichern.Text = "Bemerkungen im Protokoll speichern"
         Me.BemerkungenSpeichern.UseVisualStyleBackColor = True
         '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        '
         'AuftragsAuswahl
         '
         Me.AuftragsAuswahl.Controls.Add(Me.CLRAuftragsnummer)
@@ -986,6 +998,7 @@ Partial Class MELRETIX_Pruefung
         Me.AuftragsAuswahl.Controls.Add(Me.Label29)
         Me.AuftragsAuswahl.Controls.Add(Me.PA_Abbruch)
         Me.AuftragsAuswahl.Controls.Add(Me.PA_OK)
+        Me.AuftragsAuswahl.Controls.Add(Me.AuswahlGrid)
         Me.AuftragsAuswahl.Location = New System.Drawing.Point(1027, 5)
         Me.AuftragsAuswahl.Name = "AuftragsAuswahl"
         Me.AuftragsAuswahl.Size = New System.Drawing.Size(1018, 776)
@@ -1221,11 +1234,86 @@ Partial Class MELRETIX_Pruefung
         Me.PA_OK.Text = "OK"
         Me.PA_OK.UseVisualStyleBackColor = True
         '
+        'AuswahlGrid
+        '
+        Me.AuswahlGrid.AllowUserToAddRows = False
+        Me.AuswahlGrid.AllowUserToDeleteRows = False
+        Me.AuswahlGrid.AllowUserToResizeRows = False
+        Me.AuswahlGrid.ColumnHeadersVisible = False
+        Me.AuswahlGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridNr, Me.GridBetrAuftr, Me.GridSNR, Me.GridBeschreibung, Me.GridArtNr, Me.GridAuftr, Me.GridPos, Me.GridPN})
+        Me.AuswahlGrid.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AuswahlGrid.Location = New System.Drawing.Point(6, 80)
+        Me.AuswahlGrid.MultiSelect = False
+        Me.AuswahlGrid.Name = "AuswahlGrid"
+        Me.AuswahlGrid.ReadOnly = True
+        Me.AuswahlGrid.RowHeadersVisible = False
+        Me.AuswahlGrid.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.AuswahlGrid.Size = New System.Drawing.Size(1009, 490)
+        Me.AuswahlGrid.TabIndex = 36
+        '
+        'GridNr
+        '
+        Me.GridNr.HeaderText = "Nr"
+        Me.GridNr.Name = "GridNr"
+        Me.GridNr.ReadOnly = True
+        Me.GridNr.Width = 44
+        '
+        'GridBetrAuftr
+        '
+        Me.GridBetrAuftr.HeaderText = "BetrAuftr"
+        Me.GridBetrAuftr.Name = "GridBetrAuftr"
+        Me.GridBetrAuftr.ReadOnly = True
+        Me.GridBetrAuftr.Width = 110
+        '
+        'GridSNR
+        '
+        Me.GridSNR.HeaderText = "SNR"
+        Me.GridSNR.Name = "GridSNR"
+        Me.GridSNR.ReadOnly = True
+        Me.GridSNR.Width = 93
+        '
+        'GridBeschreibung
+        '
+        Me.GridBeschreibung.HeaderText = "Beschreibung"
+        Me.GridBeschreibung.Name = "GridBeschreibung"
+        Me.GridBeschreibung.ReadOnly = True
+        Me.GridBeschreibung.Width = 452
+        '
+        'GridArtNr
+        '
+        Me.GridArtNr.HeaderText = "ArtNum"
+        Me.GridArtNr.Name = "GridArtNr"
+        Me.GridArtNr.ReadOnly = True
+        Me.GridArtNr.Width = 96
+        '
+        'GridAuftr
+        '
+        Me.GridAuftr.HeaderText = "Auftr.Nr"
+        Me.GridAuftr.Name = "GridAuftr"
+        Me.GridAuftr.ReadOnly = True
+        Me.GridAuftr.Width = 102
+        '
+        'GridPos
+        '
+        Me.GridPos.HeaderText = "Pos"
+        Me.GridPos.Name = "GridPos"
+        Me.GridPos.ReadOnly = True
+        Me.GridPos.Width = 54
+        '
+        'GridPN
+        '
+        Me.GridPN.HeaderText = "PN"
+        Me.GridPN.Name = "GridPN"
+        Me.GridPN.ReadOnly = True
+        Me.GridPN.Width = 43
+        '
         'MELRETIX_Pruefung
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1306, 783)
+        Me.Controls.Add(Me.BitteWarten)
+        Me.Controls.Add(Me.AllesOK)
         Me.Controls.Add(Me.AuftragsAuswahl)
         Me.Controls.Add(Me.BemerkungenSpeichern)
         Me.Controls.Add(Me.InfoBox)
@@ -1296,6 +1384,7 @@ Partial Class MELRETIX_Pruefung
         Me.InfoBox.ResumeLayout(False)
         Me.BitteWarten.ResumeLayout(False)
         Me.AllesOK.ResumeLayout(False)
+        CType(Me.AuswahlGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.AuftragsAuswahl.ResumeLayout(False)
         Me.AuftragsAuswahl.PerformLayout()
         Me.ResumeLayout(False)

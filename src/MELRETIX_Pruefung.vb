@@ -43,6 +43,15 @@ Partial Public Class MELRETIX_Pruefung
     Friend WithEvents Label29 As Label
     Friend WithEvents PA_Abbruch As Button
     Friend WithEvents PA_OK As Button
+    Friend WithEvents AuswahlGrid As DataGridView
+    Friend WithEvents GridNr As DataGridViewTextBoxColumn
+    Friend WithEvents GridBetrAuftr As DataGridViewTextBoxColumn
+    Friend WithEvents GridSNR As DataGridViewTextBoxColumn
+    Friend WithEvents GridBeschreibung As DataGridViewTextBoxColumn
+    Friend WithEvents GridArtNr As DataGridViewTextBoxColumn
+    Friend WithEvents GridAuftr As DataGridViewTextBoxColumn
+    Friend WithEvents GridPos As DataGridViewTextBoxColumn
+    Friend WithEvents GridPN As DataGridViewTextBoxColumn
 
     Public rx_drehmoment_internal As String
     Public rx_drehmoment As String

@@ -20,7 +20,12 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.LANVOBEX.MELRETIX.MELRETIX
+            ' "Pruefung" on the command line starts the test station; without it, the service program.
+            If Me.CommandLineArgs.Contains("Pruefung") Then
+                Me.MainForm = Global.LANVOBEX.MELRETIX.MELRETIX_Pruefung
+            Else
+                Me.MainForm = Global.LANVOBEX.MELRETIX.MELRETIX
+            End If
         End Sub
     End Class
 End Namespace

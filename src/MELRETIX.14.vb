@@ -26,6 +26,7 @@ Partial Public Class MELRETIX
         ReDim CSVEmpfangsVariablen(8)
         rx_values = New String() {}
         com_enable = True
+        SerialPortEvents.Watch(MSCommPC)
 
         ' Einstellungen lesen, die Form1_FormClosing gespeichert hat
         txtPcPort.Text = My.Settings.DefaultPort

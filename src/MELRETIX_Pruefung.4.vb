@@ -544,6 +544,8 @@ Partial Public Class MELRETIX_Pruefung
         ' The service window drives the actuator; its start-up runs once, then it stays hidden.
         My.Forms.MELRETIX.Show()
         My.Forms.MELRETIX.Hide()
+        ' Mono raises no DataReceived by itself; the watcher raises it for the gauge's port.
+        SerialPortEvents.Watch(MSCommTorque)
         Init()
     End Sub
 

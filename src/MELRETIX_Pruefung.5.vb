@@ -57,6 +57,8 @@ Partial Public Class MELRETIX_Pruefung
         For ua = 0 To array_anzahl - 1
             AuswahlGrid.Rows.Add(ua + 1, Betriebsauftragsnummer_array(ua), Seriennummer_array(ua), Artikelbeschreibung_array(ua), Artikelnummer_array(ua), Auftragsnummer_array(ua), Position_array(ua), Pruefprogrammnummer_array(ua))
         Next
+        ' Nothing counts as chosen until a row is clicked (L_* labels).
+        AuswahlGrid.ClearSelection()
     End Sub
     ''' <summary>
     ''' Reads one file of "Key = Value" lines into the next free slot. Keys are compared after
@@ -425,7 +427,6 @@ Partial Public Class MELRETIX_Pruefung
         Dateiname = "PA_" + L_SNR.Text + ".info"
         LokalenPruefauftragAufServerVerschieben(False)
         My.Computer.FileSystem.MoveFile(Path_Pruefauftraege_Aktiv + "\" + Dateiname, Path_Pruefauftrag_Lokal + "\" + Dateiname)
-        PruefprogrammauswahlLoeschen()
         LokaleAuftragsdateiEinlesen(Path_Pruefauftrag_Lokal + "\" + Dateiname)
         AuftragsAuswahl.Visible = False
         UnLockFileServer()

@@ -37,9 +37,10 @@ background() {
     echo $! > "$DIR/$name.pid"
 }
 
+# wait_for TEST...: waits up to 10 s for the test to pass
 wait_for() {
-    for _ in $(seq 50); do [ -e "$1" ] && return 0; sleep 0.1; done
-    echo "devices.sh: $1 did not appear" >&2; exit 1
+    for _ in $(seq 100); do "$@" && return 0; sleep 0.1; done
+    echo "devices.sh: gave up waiting for: $*" >&2; exit 1
 }
 
 start() {
@@ -50,9 +51,10 @@ start() {
     mono_config "$DIR"
     background socat-board socat pty,raw,echo=0,link="$BOARD_PORT" pty,raw,echo=0,link=board
     background socat-gauge socat pty,raw,echo=0,link="$GAUGE_PORT" pty,raw,echo=0,link=gauge
-    wait_for "$DIR/board"; wait_for "$DIR/gauge"
+    wait_for test -e "$DIR/board"; wait_for test -e "$DIR/gauge"
     background board mono "$HERE/Board/bin/Debug/net48/Board.exe" board
     background gauge mono "$HERE/ForceGauge/bin/Debug/net48/ForceGauge.exe" gauge --set force.txt
+    wait_for grep -q ready "$DIR/board.log"; wait_for grep -q ready "$DIR/gauge.log"
     echo "export MONO_CONFIG=$DIR/mono.config MONO_IOMAP=all   # run the program in $DIR"
 }
 

@@ -3,7 +3,8 @@
 Module Board
 
     Dim f(129) As String                        ' frame fields 1 to 129 (f(0) unused)
-    Dim port As FileStream
+    Dim port, ausgang As FileStream             ' the pty, opened once for reading and once for writing: one
+    '                                             FileStream doing both sends what it read back out
     Dim zufall As New Random()
     Dim challenge As Integer                    ' digits sent in answer to "*"
     Dim keyOk As Boolean                        ' the key 4 * challenge + 1212 has arrived
@@ -24,7 +25,9 @@ Module Board
 
     Sub Main(args() As String)
         Startwerte()
-        port = New FileStream(If(args.Length > 0, args(0), "board"), FileMode.Open, FileAccess.ReadWrite)
+        Dim pfad As String = If(args.Length > 0, args(0), "board")
+        port = New FileStream(pfad, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+        ausgang = New FileStream(pfad, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
         Console.WriteLine("board ready on " & port.Name)
         Dim zeile As New StringBuilder()
         Dim puffer(255) As Byte
@@ -281,8 +284,8 @@ Module Board
     End Function
 
     Sub Senden(daten As Byte())
-        port.Write(daten, 0, daten.Length)
-        port.Flush()
+        ausgang.Write(daten, 0, daten.Length)
+        ausgang.Flush()
     End Sub
 
 End Module

@@ -16,7 +16,9 @@ Module ForceGauge
             End If
         Next
         Dim uhr As Stopwatch = Stopwatch.StartNew()
-        Dim port As New FileStream(pfad, FileMode.Open, FileAccess.ReadWrite)
+        ' Opened once for reading and once for writing: one FileStream doing both sends what it read back out.
+        Dim port As New FileStream(pfad, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+        Dim ausgang As New FileStream(pfad, FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
         Console.WriteLine("force gauge ready on " & port.Name)
         Dim empfangen As String = ""
         Dim puffer(63) As Byte
@@ -35,8 +37,8 @@ Module ForceGauge
                 Dim zeile As String = kraft.ToString("0.00", Globalization.CultureInfo.InvariantCulture)
                 Console.WriteLine("TA$ > " & zeile)
                 Dim daten() As Byte = Encoding.ASCII.GetBytes(zeile & vbCrLf)
-                port.Write(daten, 0, daten.Length)
-                port.Flush()
+                ausgang.Write(daten, 0, daten.Length)
+                ausgang.Flush()
                 stelle = empfangen.IndexOf("TA$")
             End While
             ' Keep at most the last two characters: the start of a "TA$" split across reads.

@@ -480,7 +480,7 @@ err_abort:
     End Function
     Public Function MELRETIX_Get_Istwert() As Long
         ' -99 while there is no connection to the board
-        If Timer_Variablenanforderung.Enabled = False Or txt_rx(27).Text = "" Then Return -99
+        If Timer_Variablenanforderung.Enabled = False OrElse txt_rx(27).Text = "" Then Return -99
         Return Val(txt_rx(27).Text)
     End Function
 

@@ -92,6 +92,12 @@ Partial Public Class MELRETIX
         cmdschreibe_aus_csv.Enabled = False
         disable_valvecurve()
         fr_flash_parameter.Enabled = False
+        cmd_set_flash0.Enabled = False
+        cmd_set_flash1.Enabled = False
+        cmd_set_flash2.Enabled = False
+        cmd_set_flash3.Enabled = False
+        cmd_set_flash4.Enabled = False
+        cmd_set_flash5.Enabled = False
 
         Label128.Visible = False
         txt_betriebsauftrags_nummer.Visible = False
@@ -167,6 +173,12 @@ Partial Public Class MELRETIX
         vk_set9.Enabled = True
         vk_set10.Enabled = True
         fr_flash_parameter.Enabled = True
+        cmd_set_flash0.Enabled = True
+        cmd_set_flash1.Enabled = True
+        cmd_set_flash2.Enabled = True
+        cmd_set_flash3.Enabled = True
+        cmd_set_flash4.Enabled = True
+        cmd_set_flash5.Enabled = True
         cmd_set_flash6.Enabled = True
         cmd_set_flash7.Enabled = True
         cmd_set_flash8.Enabled = True
@@ -334,6 +346,7 @@ Partial Public Class MELRETIX
         com_enable = False
         zeigemodus = True
         fr_info.Visible = True
+        fr_info.BringToFront()
         fr_flash_parameter.Visible = False
 
         CSVZeigeVariablen = csv_lese_spalten_2
@@ -394,6 +407,31 @@ Partial Public Class MELRETIX
     Private Sub Timer_enable_betriebsauftrag_search_Tick(sender As Object, e As EventArgs) Handles Timer_enable_betriebsauftrag_search.Tick
         cmd_auftrag_einlesen.Enabled = True
         Timer_enable_betriebsauftrag_search.Enabled = False
+    End Sub
+
+#End Region
+
+#Region "Flash-Parameter"
+
+    ''' <summary>
+    ''' Flash parameters 0 to 5: the typed value goes out with the command Timer_Write_Dataset sends
+    ''' for the same value.
+    ''' </summary>
+    Private Sub cmd_set_flash0_Click(sender As Object, e As EventArgs) Handles cmd_set_flash0.Click, cmd_set_flash1.Click, cmd_set_flash2.Click, cmd_set_flash3.Click, cmd_set_flash4.Click, cmd_set_flash5.Click
+        Dim befehl As String() = {"SO_F=", "MA_W=", "MI_W=", "MA_K=", "MI_K=", "SE_N="}
+        Dim feld As TextBox() = {set_flash0, set_flash1, set_flash2, set_flash3, set_flash4, set_flash5}
+        Dim i As Integer = Array.IndexOf(New Button() {cmd_set_flash0, cmd_set_flash1, cmd_set_flash2, cmd_set_flash3, cmd_set_flash4, cmd_set_flash5}, sender)
+
+        If feld(i).Text = "" Then
+            If language = "deutsch" Then
+                MessageBox.Show("Bitte das Feld ausfüllen!", "Information")
+            Else
+                MessageBox.Show("please fill in the textbox!", "Information")
+            End If
+        Else
+            MSCommPC.Write(befehl(i) & Replace(feld(i).Text, " ", "") & vbCr)
+            feld(i).Text = ""
+        End If
     End Sub
 
 #End Region

@@ -216,7 +216,7 @@ Partial Public Class MELRETIX
             comboxSoftwareSchalter.Items.Add("3: Brenner + Falk")
             comboxSoftwareSchalter.Items.Add("4: Kalibrierwertreduzierung")
             comboxSoftwareSchalter.Items.Add("5: Q-Antrieb")
-            comboxSoftwareSchalter.SelectedItem = Val(txt_soft_schalter.Text)
+            comboxSoftwareSchalter.SelectedIndex = Val(txt_soft_schalter.Text)
             comboxSoftwareSchalter.BackColor = Color.White
             last_combo = 1
         End If
@@ -228,7 +228,7 @@ Partial Public Class MELRETIX
             comboxSoftwareSchalter.Items.Add("3: ---")
             comboxSoftwareSchalter.Items.Add("4: ---")
             comboxSoftwareSchalter.Items.Add("5: Q-Antrieb")
-            comboxSoftwareSchalter.SelectedItem = Val(txt_soft_schalter.Text)
+            comboxSoftwareSchalter.SelectedIndex = Val(txt_soft_schalter.Text)
             comboxSoftwareSchalter.BackColor = Color.White
             last_combo = 2
         End If

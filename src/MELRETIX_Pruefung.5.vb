@@ -57,8 +57,6 @@ Partial Public Class MELRETIX_Pruefung
         For ua = 0 To array_anzahl - 1
             AuswahlGrid.Rows.Add(ua + 1, Betriebsauftragsnummer_array(ua), Seriennummer_array(ua), Artikelbeschreibung_array(ua), Artikelnummer_array(ua), Auftragsnummer_array(ua), Position_array(ua), Pruefprogrammnummer_array(ua))
         Next
-        ' Nothing counts as chosen until a row is clicked (L_* labels).
-        AuswahlGrid.ClearSelection()
     End Sub
     ''' <summary>
     ''' Reads one file of "Key = Value" lines into the next free slot. Keys are compared after
@@ -419,8 +417,9 @@ Partial Public Class MELRETIX_Pruefung
 
     Private Sub PA_OK_Click(sender As Object, e As EventArgs) Handles PA_OK.Click
         Dim Dateiname As String
-        ' The order chosen in the table (L_SNR) becomes the station's one local order; an order
-        ' still held is handed back first.
+        ' The highlighted order (shown in the L_* labels) becomes the station's one local order; an
+        ' order still held is handed back first.
+        AuswahlGrid_Click(AuswahlGrid, e)
         If L_SNR.Text = "" Then
             Exit Sub
         End If

@@ -3,7 +3,7 @@ Imports LANVOBEX.MELRETIX.My
 ' Access levels: the password dialog sets the level, Timer_sec_level applies it.
 Public Class LevelTests
 
-    Private Shared Sub Anmelden(f As MELRETIX, passwort As String)
+    Friend Shared Sub Anmelden(f As MELRETIX, passwort As String)
         Dim pw = MyProject.Forms.PW
         pw.Show()
         pw.txt_pw.Text = passwort

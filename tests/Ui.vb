@@ -34,7 +34,7 @@ Public Module Ui
                        End Try
                        fertig.Set()
                    End Sub)
-        fertig.Wait()
+        If Not fertig.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("the UI thread did not finish the test")
         If fehler IsNot Nothing Then Throw New Exception(fehler.Message, fehler)
     End Sub
 

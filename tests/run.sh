@@ -9,7 +9,7 @@ done
 RUNNER="$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe)"
 cd tests/bin/Debug/net48
 status=0
-../../../../stubs/devices.sh run . xvfb-run -a -s "-screen 0 1400x1000x24" mono --debug "$RUNNER" MELRETIX.Tests.dll -noappdomain -parallel none | tee results.txt || status=$?
+../../../../stubs/devices.sh run . timeout 1500 xvfb-run -a -s "-screen 0 1400x1000x24" mono --debug "$RUNNER" MELRETIX.Tests.dll -noappdomain -parallel none | tee results.txt || status=$?
 grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' results.txt | tail -1 |
     awk -F'[:,] *' '{print $2-$4-$6-$8 " passed, " $6+$4 " failed, " $8 " skipped"}'
 exit $status

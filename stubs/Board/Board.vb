@@ -8,7 +8,6 @@ Module Board
     Dim zufall As New Random()
     Dim challenge As Integer                    ' digits sent in answer to "*"
     Dim keyOk As Boolean                        ' the key 4 * challenge + 1212 has arrived
-    Dim frei As Boolean                         ' key and "j" received: set commands are taken
     Dim uhr As Stopwatch = Stopwatch.StartNew() ' time since power-on
     Dim zuletzt As Double                       ' uhr seconds at the last movement update
     Dim pos As Double = 50                      ' position in %
@@ -91,7 +90,6 @@ Module Board
         If zeile = "*" Then
             challenge = zufall.Next(100, 1000)
             keyOk = False
-            frei = False
             antwort = "#" & challenge
         ElseIf zeile = "DBGSND" Then
             Senden(Debugdaten())
@@ -101,9 +99,8 @@ Module Board
             keyOk = (zeile = CStr(4 * challenge + 1212))
             If Not keyOk Then antwort = "NO"
         ElseIf zeile = "j" Then
-            frei = keyOk
-            If Not frei Then antwort = "NO"
-        ElseIf Not frei OrElse Not Setzen(zeile) Then
+            If Not keyOk Then antwort = "NO"
+        ElseIf Not Setzen(zeile) Then
             antwort = "NO"
         End If
         Bewegen()

@@ -286,7 +286,6 @@ Partial Public Class MELRETIX
             datensatz_anhaengen(IO.Path.Combine(pfad, SerNummerCSV & ".csv"))
         Catch ex As IO.IOException
             gewartet_mit_speichern = 1
-            Timer_warte_mit_speichern.Interval = 3000
             Timer_warte_mit_speichern.Enabled = True
             Exit Sub
         End Try
@@ -307,7 +306,6 @@ Partial Public Class MELRETIX
             datensatz_anhaengen(AppPath() + "\" + seriennummer + "_zwischengespeichert.csv")
         Catch ex As IO.IOException
             gewartet_mit_zwischenspeichern = 1
-            Timer_warte_mit_speichern.Interval = 3000
             Timer_warte_mit_speichern.Enabled = True
             Exit Sub
         End Try

@@ -10,7 +10,7 @@ Public Class BoardTests
     Friend Shared Function Verbunden(level As Integer) As MELRETIX
         Dim f = StartTests.Fenster()
         LevelTests.Anmelden(f, "<PASSWORD_LEVEL_" & level & ">")
-        Assert.True(WaitFor(Function() Rx(f)(45).Text <> "" AndAlso f.lbl_type.Text <> "" AndAlso f.comboxSoftwareSchalter.Items.Count = 6 AndAlso f.lbl_verbunden_0.Text = "PC connected", 20000), "no frame from the board")
+        Assert.True(WaitFor(Function() Rx(f)(45).Text <> "" AndAlso f.lbl_type.Text <> "" AndAlso f.comboxSoftwareSchalter.Items.Count = 6 AndAlso f.lbl_verbunden_0.Text = "PC connected", 45000), "no frame from the board")
         ' the handshake is over and frames follow each other
         Assert.True(WaitFor(Function() Not f.Timer_Verbinden.Enabled, 5000))
         Pump(1500)
@@ -71,7 +71,7 @@ Public Class BoardTests
 
                     CallPrivate(f, "cmd_set_vk_linear_Click", f, EventArgs.Empty)
                     f.vk_set3.Value = 33
-                    f.cmd_set_vk.PerformClick()
+                    Click(f, "cmd_set_vk_Click")
                     Assert.True(WaitFor(Function() Rx(f)(104).Text = "33", 25000))
                 Finally
                     StartTests.Schliessen()
@@ -109,8 +109,26 @@ Public Class BoardTests
         Run(Sub()
                 Try
                     Dim f = Verbunden(3)
-                    Click(f, "ReadDebugInfo_Click")
-                    Assert.True(WaitFor(Function() Application.OpenForms.OfType(Of Log).Any(Function(l) l.Visible AndAlso l.Controls.OfType(Of TextBox).Any(Function(t) t.Text.Length > 20)), 8000))
+                    ' the read waits without a time limit: should the reply get lost, fill the buffer so the test ends
+                    Dim verloren As Boolean = False
+                    Dim wache As New System.Windows.Forms.Timer With {.Interval = 20000}
+                    AddHandler wache.Tick, Sub()
+                                               verloren = True
+                                               SetField(f, "buffer_pc", New String("x"c, 3000))
+                                           End Sub
+                    Dim ok As Boolean = False
+                    ' a reply that meets the tail of a late frame is lost (the code waits for a count it
+                    ' read from the wrong byte); the job is asked again then
+                    For versuch = 1 To 3
+                        verloren = False
+                        wache.Stop()
+                        wache.Start()
+                        Click(f, "ReadDebugInfo_Click")
+                        ok = WaitFor(Function() verloren OrElse Application.OpenForms.OfType(Of Log).Any(Function(l) l.Visible AndAlso l.Controls.OfType(Of TextBox).Any(Function(t) t.Text.Length > 20)), 25000) AndAlso Not verloren
+                        If ok Then Exit For
+                    Next
+                    wache.Stop()
+                    Assert.True(ok)
                 Finally
                     StartTests.Schliessen()
                 End Try

@@ -14,6 +14,7 @@ Public Class CsvTests
             rx(i).Text = CStr(1000 + i)
         Next
         rx(17).Text = "1" : rx(18).Text = "0" : rx(19).Text = "1" : rx(20).Text = "0"
+        rx(27).Text = "50" : rx(39).Text = "1"
         rx(45).Text = seriennummer
         rx(100).Text = "2"
     End Sub
@@ -43,7 +44,7 @@ Public Class CsvTests
                     Assert.Equal("1044", f.read_txt3.Text)
                     Assert.Equal("1059", f.read_txt4.Text)
                     Assert.Equal("777123", f.read_txt6.Text)
-                    Assert.Equal("1039", f.read_txt7.Text)
+                    Assert.Equal("1", f.read_txt7.Text)
                     Assert.Equal("galvanically isolated", f.txt_dataset_board_csv.Text)
                     Assert.True(Gesetzt(f.PictureBox_dataset_lj_1_close))
                     Assert.False(Gesetzt(f.PictureBox_dataset_lj_2_close))

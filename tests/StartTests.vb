@@ -19,6 +19,8 @@ Public Class StartTests
         MyProject.Forms.MELRETIX = Nothing
         MyProject.Forms.PW = Nothing
         Pump(100)
+        ' a handler that ran while closing may have made a new default instance, whose timers would open the port
+        MyProject.Forms.MELRETIX = Nothing
     End Sub
 
     <Fact>

@@ -1,7 +1,7 @@
 #!/bin/bash
 # Builds the program, the stand-ins and the tests, and runs all tests under Mono and Xvfb. The device
 # stand-ins run on pty pairs in the test folder (COM4: control board, COM5: force gauge).
-set -e
+set -e -o pipefail
 cd "$(dirname "$0")/.."
 for p in stubs/Board/Board.vbproj stubs/ForceGauge/ForceGauge.vbproj tests/MELRETIX.Tests.vbproj; do
     dotnet build "$p" -v q -nologo > /dev/null || dotnet build "$p" -v q -nologo

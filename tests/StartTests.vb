@@ -14,6 +14,8 @@ Public Class StartTests
 
     Friend Shared Sub Schliessen()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            ' Mono leaves a disposed form's port open, and a second reader would take the board's replies
+            If TypeOf f Is MELRETIX Then DirectCast(f, MELRETIX).MSCommPC.Close()
             f.Dispose()
         Next
         MyProject.Forms.MELRETIX = Nothing

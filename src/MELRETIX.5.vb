@@ -101,8 +101,7 @@ Partial Public Class MELRETIX
             comboxSoftwareSchalter.BackColor = Color.White
 
             txt_pp_betriebsauftrags_nummer.Text = txt_betriebsauftrags_nummer.Text
-            ' This copies the selected list position into the test report field.
-            txt_pp_seriennummer.Text = cmb_seriennummer_liste.SelectedIndex
+            txt_pp_seriennummer.Text = cmb_seriennummer_liste.Text
 
             ' The list stays disabled after the click. Nothing in this handler enables it again.
             cmb_seriennummer_liste.Enabled = False

@@ -343,11 +343,11 @@ Partial Public Class MELRETIX
         vorlage_exis = False
 
         ' This records whether the target report already exists. Later steps use it to choose
-        ' between extending the tester list and saving under a new name.
+        ' between opening the template or the report and between a new and an extended tester list.
         If File.Exists(speicherpfad_ziel_prüfprotokoll + txt_pp_betriebsauftrags_nummer.Text + ".xls") Then vorlage_exis = True   'check if file already exists-->Save as
 
 
-        Vorlagepfad = "C:\Users\Max Mustermann\Desktop\Prüfprotokoll_Vorlage.xls"
+        If vorlage_exis = True Then Vorlagepfad = speicherpfad_ziel_prüfprotokoll + txt_pp_betriebsauftrags_nummer.Text + ".xls"   'an existing report gets the next unit
 
         With objExcel
 
@@ -426,9 +426,8 @@ Partial Public Class MELRETIX
         If pos = 0 Then
             objWorksheet.Cells(27, 2).Value = objWorksheet.Cells(27, 2).Value & ", " & txt_pp_prüfer.Text                       'add name to name list
         End If
-        ' SaveAs runs only when no report with this order number exists yet. The target name is
-        ' the target path plus the order number plus ".xls".
-        If vorlage_exis = False Then objWorksheet.SaveAs(speicherpfad_ziel_prüfprotokoll + txt_pp_betriebsauftrags_nummer.Text + ".xls")                   'write name on saving
+        ' The target name is the target path plus the order number plus ".xls".
+        objWorksheet.SaveAs(speicherpfad_ziel_prüfprotokoll + txt_pp_betriebsauftrags_nummer.Text + ".xls")                   'write name on saving
 
 
 

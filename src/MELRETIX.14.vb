@@ -36,7 +36,6 @@ Partial Public Class MELRETIX
         DefaultPort_Torque = Val(My.Settings.DefaultPortTorque)
         speicherpfad = My.Settings.Speicherpfad
         speicherpfad_vorlage_prüfprotokoll = My.Settings.SpeicherpfadVorlagePruefprotokoll
-        If speicherpfad_vorlage_prüfprotokoll = "" Then speicherpfad_vorlage_prüfprotokoll = AppPath() + "\Pruefprotokoll_Vorlage.xls"
         speicherpfad_ziel_prüfprotokoll = My.Settings.Speicherpfad_Ziel_Pruefprotokoll
 
         language = My.Settings.Language

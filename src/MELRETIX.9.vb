@@ -340,6 +340,7 @@ Partial Public Class MELRETIX
         gleiche_sn = False
 
         Vorlagepfad = speicherpfad_vorlage_prüfprotokoll
+        If Vorlagepfad = "" Then Vorlagepfad = AppPath() + "\Pruefprotokoll_Vorlage.xls"   'no template configured: the one beside the program
         vorlage_exis = False
 
         ' This records whether the target report already exists. Later steps use it to choose

@@ -1,10 +1,8 @@
-Imports NPOI.HSSF.UserModel
-
 ' The test report (flash parameter tab) through the spreadsheet stand-in on files in a temporary folder,
 ' and the print text of Settings > Print.
 Public Class ReportTests
 
-    ''' <summary>The service window at level 3, its reports going to a new folder.</summary>
+    ''' <summary>The service window at level 3, its reports going to a new folder; the frame fields pass checks 0 and 1.</summary>
     Private Shared Function Fenster(ordner As String) As MELRETIX
         Dim f = StartTests.Fenster()
         LevelTests.Anmelden(f, "<PASSWORD_LEVEL_3>")
@@ -17,7 +15,7 @@ Public Class ReportTests
         Return f
     End Function
 
-    ''' <summary>One unit: the forces taken over from the display, the check, the tester; then save.</summary>
+    ''' <summary>One more unit of order A100: serial, functional check and tester; then save.</summary>
     Private Shared Function Speichern(f As MELRETIX, seriennummer As String, pruefer As String, ParamArray antworten As String()) As List(Of String)
         f.txt_pp_betriebsauftrags_nummer.Text = "A100"
         f.txt_pp_seriennummer.Text = seriennummer
@@ -28,7 +26,7 @@ Public Class ReportTests
 
     Private Shared Function Blatt(datei As String) As NPOI.SS.UserModel.ISheet
         Using fs As New IO.FileStream(datei, IO.FileMode.Open, IO.FileAccess.Read)
-            Return New HSSFWorkbook(fs).GetSheet("Tabelle1 (2)")
+            Return New NPOI.HSSF.UserModel.HSSFWorkbook(fs).GetSheet("Tabelle1 (2)")
         End Using
     End Function
 

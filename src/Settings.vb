@@ -20,6 +20,19 @@ Public Class Settings
                 MELRETIX.MSCommPC.PortName = "COM" & MELRETIX.txtPcPort.Text
                 MELRETIX.MSCommPC.Open()
             End If
+            ' The torque label, in either language: the number is kept and the gauge port opened
+            ' through the test station's gauge code.
+            If lb1.Text = "Torquemeter-Portnumber:" Or lb1.Text = "Kraftmesser-Portnummer:" Then
+                MELRETIX.txt_com_torque_port.Text = txt_settings.Text
+                MELRETIX.DefaultPort_Torque = Val(txt_settings.Text)
+                If MELRETIX_Pruefung.MSCommTorque.IsOpen Then
+                    MELRETIX_Pruefung.MSCommTorque.Close()
+                End If
+                On Error GoTo L0
+                MELRETIX_Pruefung.SetComportKraftMessDose(MELRETIX.DefaultPort_Torque)
+                MELRETIX_Pruefung.MSCommTorque.Open()
+                MELRETIX.txt_com_torque_port.BackColor = System.Drawing.SystemColors.MenuBar
+            End If
 L0:
             ' Codes 8005 and 5 both show the same busy-port message.
             If Err.Number = 8005 Then
@@ -31,7 +44,7 @@ L0:
             If Err.Number = 57 Then
 
                 ' Code 57 only greys the torque port box when the dialog shows the torque label.
-                If lb1.Text = "Torquemeter-Portnumber:" Then
+                If lb1.Text = "Torquemeter-Portnumber:" Or lb1.Text = "Kraftmesser-Portnummer:" Then
                     MELRETIX.txt_com_torque_port.BackColor = System.Drawing.Color.Gray
                 End If
             End If

@@ -2,6 +2,9 @@ Partial Public Class MELRETIX
 
 #Region "Kraftmesser"
 
+    ' The station form whose gauge port this window reads.
+    Private Shared torque_station As MELRETIX_Pruefung
+
     ''' <summary>
     ''' Every tick one reading of the force gauge through the test station's gauge code
     ''' (SetComportKraftMessDose, KraftMessen) on the port of txt_com_torque_port: the value goes to
@@ -10,6 +13,7 @@ Partial Public Class MELRETIX
     ''' </summary>
     Private Sub Torque_Blink_Tick(sender As Object, e As EventArgs) Handles Torque_Blink.Tick
         Dim wert As Double
+        Dim station As MELRETIX_Pruefung
 
         ' In the test station the gauge belongs to the station's own steps.
         If My.Application.CommandLineArgs.Contains("Pruefung") Then
@@ -20,13 +24,20 @@ Partial Public Class MELRETIX
         ' KraftMessen pumps messages while it waits, so the timer is off until the reading is in.
         Torque_Blink.Enabled = False
         ' The station form is used without being shown: its Load would show and hide this window
-        ' and its Init looks for the file server. Only the watcher its Load starts is needed here.
-        If torque_einschalt_counter = 0 Then
-            SerialPortEvents.Watch(My.Forms.MELRETIX_Pruefung.MSCommTorque)
-            My.Forms.MELRETIX_Pruefung.SetComportKraftMessDose(Val(txt_com_torque_port.Text))
-            torque_einschalt_counter = 1
+        ' and its Init looks for the file server. Only the watcher its Load starts is needed here,
+        ' once per port: a second watcher's ReadLine would wait on the closed port and take what a
+        ' later port gets.
+        station = My.Forms.MELRETIX_Pruefung
+        If station IsNot torque_station Then
+            torque_station = station
+            SerialPortEvents.Watch(station.MSCommTorque)
         End If
-        wert = My.Forms.MELRETIX_Pruefung.KraftMessen()
+        ' The name can only be set while the port is closed; an open port keeps the name it was opened
+        ' with.
+        If Not station.MSCommTorque.IsOpen Then
+            station.SetComportKraftMessDose(Val(txt_com_torque_port.Text))
+        End If
+        wert = station.KraftMessen()
         ' The window may have been closed while KraftMessen waited.
         If IsDisposed Then Exit Sub
         Torque_Blink.Enabled = True

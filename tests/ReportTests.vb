@@ -118,6 +118,8 @@ Public Class ReportTests
                     Assert.Contains("no values for printing available", boxen.Single())
 
                     CsvTests.Werte(f, "777 123")
+                    f.Torque_Blink.Enabled = False
+                    f.txt_drehmo_min_hold.Text = ""
                     f.txt_drehmo_max_hold.Text = "2.75"
                     boxen = Answering(Sub() Click(f, "PrintToolStripMenuItem_Click"), "Cancel")
                     Assert.StartsWith("Print", boxen.Single())

@@ -139,7 +139,7 @@ Public Class StationTests
         Run(Sub()
                 Dateien()
                 Try
-                    BoardTests.Verbunden(3)
+                    BoardTests.Verbunden(3).Torque_Blink.Enabled = False    ' the station form reads the gauge itself here
                     Dim s = Station()
                     File.WriteAllText("force.txt", "-3.05")
                     Assert.Empty(MitOk(s, Sub() Click(s, "Step3_Click")))
@@ -188,7 +188,7 @@ Public Class StationTests
         Run(Sub()
                 Dateien()
                 Try
-                    BoardTests.Verbunden(3)
+                    BoardTests.Verbunden(3).Torque_Blink.Enabled = False    ' the station form reads the gauge itself here
                     Dim s = Station()
                     s.Position.Text = "30"
                     Click(s, "Anfahren_Click")

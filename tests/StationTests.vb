@@ -192,7 +192,8 @@ Public Class StationTests
                     Dim s = Station()
                     s.Position.Text = "30"
                     Click(s, "Anfahren_Click")
-                    Assert.InRange(MyProject.Forms.MELRETIX.MELRETIX_Get_Istwert(), 29, 31)
+                    ' the wait ends on 12 settled readings or on its time limit; the next frames show where the drive stands
+                    Assert.True(WaitFor(Function() Math.Abs(MyProject.Forms.MELRETIX.MELRETIX_Get_Istwert() - 30) <= 1, 20000))
                     Assert.False(Gesetzt(s.BitteWarten))
                 Finally
                     Schliessen()

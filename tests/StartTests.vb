@@ -7,7 +7,9 @@ Public Class StartTests
         Dim f As MELRETIX = MyProject.Forms.MELRETIX
         If Not f.Visible Then
             f.Show()
-            Pump(300)
+            ' until Timer_sec_level has opened the password dialog the start-up asks for
+            WaitFor(Function() Not CBool(GetField(f, "pw_show")), 5000)
+            Pump(100)
         End If
         Return f
     End Function

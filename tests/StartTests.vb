@@ -15,6 +15,9 @@ Public Class StartTests
     End Function
 
     Friend Shared Sub Schliessen()
+        ' the default instance too, shown or not (its timers open the port all the same)
+        Dim standard = TryCast(GetField(MyProject.Forms, "m_MELRETIX"), MELRETIX)
+        If standard IsNot Nothing AndAlso Not standard.IsDisposed Then standard.MSCommPC.Close()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             ' Mono leaves a disposed form's port open, and a second reader would take the board's replies
             If TypeOf f Is MELRETIX Then DirectCast(f, MELRETIX).MSCommPC.Close()
@@ -24,6 +27,8 @@ Public Class StartTests
         MyProject.Forms.PW = Nothing
         Pump(100)
         ' a handler that ran while closing may have made a new default instance, whose timers would open the port
+        standard = TryCast(GetField(MyProject.Forms, "m_MELRETIX"), MELRETIX)
+        If standard IsNot Nothing AndAlso Not standard.IsDisposed Then standard.MSCommPC.Close()
         MyProject.Forms.MELRETIX = Nothing
     End Sub
 

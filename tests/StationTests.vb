@@ -193,7 +193,8 @@ Public Class StationTests
                     s.Position.Text = "30"
                     Click(s, "Anfahren_Click")
                     ' the wait ends on 12 settled readings or on its time limit; the next frames show where the drive stands
-                    Assert.True(WaitFor(Function() Math.Abs(MyProject.Forms.MELRETIX.MELRETIX_Get_Istwert() - 30) <= 1, 20000))
+                    Dim m = MyProject.Forms.MELRETIX
+                    Assert.True(WaitFor(Function() Math.Abs(m.MELRETIX_Get_Istwert() - 30) <= 1, 20000), "com_enable " & m.com_enable & " poll " & m.Timer_Variablenanforderung.Enabled & " verb " & m.Timer_Verbinden.Enabled & " pw " & MyProject.Forms.PW.Visible & " wd " & m.Timer_Write_Dataset.Enabled & " vk " & m.TimerSet_VK.Enabled & " ue " & m.Timer_Übertragen.Enabled)
                     Assert.False(Gesetzt(s.BitteWarten))
                 Finally
                     Schliessen()

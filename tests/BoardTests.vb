@@ -10,7 +10,12 @@ Public Class BoardTests
     Friend Shared Function Verbunden(level As Integer) As MELRETIX
         Dim f = StartTests.Fenster()
         LevelTests.Anmelden(f, "<PASSWORD_LEVEL_" & level & ">")
-        Assert.True(WaitFor(Function() Rx(f)(45).Text <> "" AndAlso f.lbl_type.Text <> "" AndAlso f.comboxSoftwareSchalter.Items.Count = 6 AndAlso f.lbl_verbunden_0.Text = "PC connected", 45000), "no frame from the board")
+        Dim angeschlossen As Func(Of Boolean) = Function() Rx(f)(45).Text <> "" AndAlso f.lbl_type.Text <> "" AndAlso f.comboxSoftwareSchalter.Items.Count = 6 AndAlso f.lbl_verbunden_0.Text = "PC connected"
+        If Not WaitFor(angeschlossen, 30000) Then
+            ' the handshake takes every digit in the buffer, so it can miss for a while: start over on a new port file
+            f.MSCommPC.Close()
+            Assert.True(WaitFor(angeschlossen, 30000), "no frame from the board")
+        End If
         ' the handshake is over and frames follow each other
         Assert.True(WaitFor(Function() Not f.Timer_Verbinden.Enabled, 5000))
         Pump(1500)

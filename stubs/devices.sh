@@ -3,7 +3,7 @@
 # and writes the Mono config that lets SerialPort open a pty there.
 #
 #   stubs/devices.sh start DIR   pty pairs DIR/COM4<->DIR/board and DIR/COM5<->DIR/gauge, the two stand-ins,
-#                                DIR/mono.config; prints the environment the program needs; pids in DIR/*.pid
+#                                DIR/mono.config, DIR/fonts.conf; prints the environment the program needs; pids in DIR/*.pid
 #   stubs/devices.sh stop DIR    ends what start started (by the pids in DIR) and removes the links
 #   stubs/devices.sh run DIR CMD...   start, run CMD with that environment, stop when CMD ends
 #
@@ -30,6 +30,22 @@ mono_config() {
     grep -q 'name="set_attributes"' "$1/mono.config" || { echo "devices.sh: MonoPosixHelper map not found in /etc/mono/config" >&2; exit 1; }
 }
 
+# A fontconfig file in which "Microsoft Sans Serif", the forms' font, is Liberation Sans (its metrics; package
+# fonts-liberation2), so the forms come up at their designed size instead of scaled to DejaVu Sans.
+fonts_config() {
+    cat > "$1/fonts.conf" <<'EOF'
+<?xml version="1.0"?>
+<!DOCTYPE fontconfig SYSTEM "fonts.dtd">
+<fontconfig>
+  <include ignore_missing="yes">/etc/fonts/fonts.conf</include>
+  <alias binding="same">
+    <family>Microsoft Sans Serif</family>
+    <prefer><family>Liberation Sans</family></prefer>
+  </alias>
+</fontconfig>
+EOF
+}
+
 # background NAME CMD...: starts CMD in DIR with its output in DIR/NAME.log and its pid in DIR/NAME.pid
 background() {
     local name="$1"; shift
@@ -49,13 +65,14 @@ start() {
     done
     mkdir -p "$DIR"
     mono_config "$DIR"
+    fonts_config "$DIR"
     background socat-board socat pty,raw,echo=0,link="$BOARD_PORT" pty,raw,echo=0,link=board
     background socat-gauge socat pty,raw,echo=0,link="$GAUGE_PORT" pty,raw,echo=0,link=gauge
     wait_for test -e "$DIR/board"; wait_for test -e "$DIR/gauge"
     background board mono "$HERE/Board/bin/Debug/net48/Board.exe" board
     background gauge mono "$HERE/ForceGauge/bin/Debug/net48/ForceGauge.exe" gauge --set force.txt
     wait_for grep -q ready "$DIR/board.log"; wait_for grep -q ready "$DIR/gauge.log"
-    echo "export MONO_CONFIG=$DIR/mono.config MONO_IOMAP=all   # run the program in $DIR"
+    echo "export MONO_CONFIG=$DIR/mono.config MONO_IOMAP=all FONTCONFIG_FILE=$DIR/fonts.conf   # run the program in $DIR"
 }
 
 stop() {
@@ -77,7 +94,7 @@ case "$1" in
         shift 2
         start > /dev/null
         trap stop EXIT
-        MONO_CONFIG="$DIR/mono.config" MONO_IOMAP=all "$@"
+        MONO_CONFIG="$DIR/mono.config" MONO_IOMAP=all FONTCONFIG_FILE="$DIR/fonts.conf" "$@"
         ;;
     *) sed -n '5,8p' "$0" >&2; exit 2 ;;
 esac

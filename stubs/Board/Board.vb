@@ -52,7 +52,10 @@ Module Board
         Setze(30, 512)                                  ' poti 2
         Setze(31, 2137, 2048)                           ' voltage raw (24 V), voltage reference
         Setze(37, 1873, 0, 211, 0)                      ' starts, distance (computed), power-on count, softswitch
+        ' A start is a power cycle: the count goes on from the last run's, kept in the working directory.
+        If File.Exists("power_ons.txt") Then f(39) = File.ReadAllText("power_ons.txt").Trim()
         f(39) = CStr(CInt(f(39)) + 1)                   ' this power-on
+        File.WriteAllText("power_ons.txt", f(39))
         f(41) = "01.31.24"                              ' firmware
         Setze(42, 5400, 600, 5300, 700)                 ' max/min factory, max/min customer
         f(46) = "900001"                                ' serial number

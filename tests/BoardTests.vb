@@ -11,11 +11,7 @@ Public Class BoardTests
         Dim f = StartTests.Fenster()
         LevelTests.Anmelden(f, "<PASSWORD_LEVEL_" & level & ">")
         Dim angeschlossen As Func(Of Boolean) = Function() Rx(f)(45).Text <> "" AndAlso f.lbl_type.Text <> "" AndAlso f.comboxSoftwareSchalter.Items.Count = 6 AndAlso f.lbl_verbunden_0.Text = "PC connected"
-        If Not WaitFor(angeschlossen, 30000) Then
-            ' the handshake takes every digit in the buffer, so it can miss for a while: start over on a new port file
-            f.MSCommPC.Close()
-            Assert.True(WaitFor(angeschlossen, 30000), "no frame from the board")
-        End If
+        Assert.True(WaitFor(angeschlossen, 30000), "no frame from the board")
         ' the handshake is over and frames follow each other
         Assert.True(WaitFor(Function() Not f.Timer_Verbinden.Enabled, 5000))
         Pump(1500)
@@ -78,6 +74,8 @@ Public Class BoardTests
                     f.vk_set3.Value = 33
                     Click(f, "cmd_set_vk_Click")
                     Assert.True(WaitFor(Function() Rx(f)(104).Text = "33", 25000))
+                    ' the board keeps its curve: the point goes back for the tests that drive to 30 %
+                    f.MSCommPC.Write("v3=30" & vbCr)
                 Finally
                     StartTests.Schliessen()
                 End Try

@@ -15,9 +15,11 @@ Public Class StartTests
     End Function
 
     Friend Shared Sub Schliessen()
-        ' the default instance too, shown or not (its timers open the port all the same)
+        ' the default instance too, shown or not (its timers open the port all the same), and closed by the
+        ' test or not: Mono's SerialPort ignores the form's container, so a closed window's port stays open,
+        ' and its DataReceived watcher would take the board's replies from every later window
         Dim standard = TryCast(GetField(MyProject.Forms, "m_MELRETIX"), MELRETIX)
-        If standard IsNot Nothing AndAlso Not standard.IsDisposed Then standard.MSCommPC.Close()
+        If standard IsNot Nothing Then standard.MSCommPC.Close()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             ' Mono leaves a disposed form's port open, and a second reader would take the board's replies
             If TypeOf f Is MELRETIX Then DirectCast(f, MELRETIX).MSCommPC.Close()
@@ -28,7 +30,7 @@ Public Class StartTests
         Pump(100)
         ' a handler that ran while closing may have made a new default instance, whose timers would open the port
         standard = TryCast(GetField(MyProject.Forms, "m_MELRETIX"), MELRETIX)
-        If standard IsNot Nothing AndAlso Not standard.IsDisposed Then standard.MSCommPC.Close()
+        If standard IsNot Nothing Then standard.MSCommPC.Close()
         MyProject.Forms.MELRETIX = Nothing
     End Sub
 

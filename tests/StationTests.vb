@@ -40,9 +40,6 @@ Public Class StationTests
 
     Private Shared Sub Schliessen()
         MyProject.Forms.MELRETIX_Pruefung = Nothing
-        ' disposing the hidden service window leaves its port's file open here (seen), and a second reader
-        ' on COM4 takes the board's answers from the next test: close it first
-        MyProject.Forms.MELRETIX.MSCommPC.Close()
         StartTests.Schliessen()
     End Sub
 

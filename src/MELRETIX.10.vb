@@ -375,6 +375,12 @@ err_abort:
         My.Settings.Language = language
         My.Settings.Save()  ' Save Settings !!!!
 
+        ' In the test station this window is the station's link to the drive: a close by the user only hides it.
+        If e.CloseReason = CloseReason.UserClosing And My.Application.ApplicationContext.MainForm IsNot Me Then
+            e.Cancel = True
+            Hide()
+        End If
+
     End Sub
 
     Private Sub menue_Click(sender As System.Object, e As System.EventArgs) Handles menue.Click

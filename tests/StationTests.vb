@@ -181,18 +181,25 @@ Public Class StationTests
     End Sub
 
     <Fact>
-    Public Sub Anfahren_DrivesToThePositionAndWaitsTillItStands()
+    Public Sub Anfahren_DrivesToThePositionAndWaitsTillItStands_AlsoAfterTheServiceWindowWasClosed()
         Run(Sub()
                 Dateien()
                 Try
                     BoardTests.Verbunden(3).Torque_Blink.Enabled = False    ' the station form reads the gauge itself here
                     Dim s = Station()
+                    ' the user opens the service window from the station and closes it: it stays, hidden
+                    Click(s, "FormOpen_Click")
+                    Dim fenster = MyProject.Forms.MELRETIX
+                    fenster.Close()
+                    Assert.False(fenster.IsDisposed OrElse fenster.Visible)
                     s.Position.Text = "30"
                     Click(s, "Anfahren_Click")
                     ' the wait ends on 12 settled readings or on its time limit; the next frames show where the drive stands
                     Dim m = MyProject.Forms.MELRETIX
                     Assert.True(WaitFor(Function() Math.Abs(m.MELRETIX_Get_Istwert() - 30) <= 1, 20000), "com_enable " & m.com_enable & " poll " & m.Timer_Variablenanforderung.Enabled & " verb " & m.Timer_Verbinden.Enabled & " pw " & MyProject.Forms.PW.Visible & " wd " & m.Timer_Write_Dataset.Enabled & " vk " & m.TimerSet_VK.Enabled & " ue " & m.Timer_Übertragen.Enabled)
                     Assert.False(Gesetzt(s.BitteWarten))
+                    Click(s, "FormOpen_Click")
+                    Assert.True(fenster.Visible)
                 Finally
                     Schliessen()
                 End Try

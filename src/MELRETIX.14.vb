@@ -190,6 +190,8 @@ Partial Public Class MELRETIX
         cmd_set_flash14.Enabled = True
         cmd_set_flash15.Enabled = True
         txt_pp_prüfer.Enabled = True
+        txt_pp_prüfer.ReadOnly = False
+        txt_pp_prüfer.BackColor = Color.White
     End Sub
 
     ''' <summary>

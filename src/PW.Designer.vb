@@ -59,7 +59,7 @@ Partial Class PW
         'txt_pw
         '
         Me.txt_pw.Location = New System.Drawing.Point(85, 12)
-        Me.txt_pw.MaxLength = 12
+        Me.txt_pw.MaxLength = 18
         Me.txt_pw.Name = "txt_pw"
         Me.txt_pw.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txt_pw.Size = New System.Drawing.Size(61, 20)

@@ -6,8 +6,8 @@ Public Class LevelTests
     Friend Shared Sub Anmelden(f As MELRETIX, passwort As String)
         Dim pw = MyProject.Forms.PW
         pw.Show()
-        pw.txt_pw.Text = passwort
-        CallPrivate(pw, "txt_pw_KeyPress", pw.txt_pw, New KeyPressEventArgs(ChrW(13)))
+        pw.txt_pw.Text = ""
+        Tippen(pw.txt_pw, passwort & vbCr)
         CallPrivate(f, "Timer_sec_level_Tick", f, EventArgs.Empty)
     End Sub
 

@@ -19,7 +19,7 @@ Public Class ReportTests
     Private Shared Function Speichern(f As MELRETIX, seriennummer As String, pruefer As String, ParamArray antworten As String()) As List(Of String)
         f.txt_pp_betriebsauftrags_nummer.Text = "A100"
         f.txt_pp_seriennummer.Text = seriennummer
-        f.txt_pp_prüfer.Text = pruefer
+        Tippen(f.txt_pp_prüfer, pruefer)
         f.Check2.Checked = True
         Return Answering(Sub() Click(f, "cmd_protokoll_speichern_Click"), antworten)
     End Function
@@ -55,7 +55,7 @@ Public Class ReportTests
                     f.txt_drehmomentanzeige.Text = "2.50" : Click(f, "cmd_wert_zu_übernehmen_Click")
                     f.txt_drehmomentanzeige.Text = "2.60" : Click(f, "cmd_wert_auf_übernehmen_Click")
                     f.txt_drehmomentanzeige.Text = "1.20" : Click(f, "cmd_wert_failsafe_übernehmen_Click")
-                    f.txt_pp_prüfer.Text = "MM"
+                    Tippen(f.txt_pp_prüfer, "MM")
                     f.Check2.Checked = True
                     f.cmd_protokoll_speichern.Enabled = False
                     Assert.True(WaitFor(Function() f.cmd_protokoll_speichern.Enabled AndAlso f.Prüfpunkt9.BackColor = Color.Green))
@@ -68,7 +68,8 @@ Public Class ReportTests
                                  {"E2", "A9", "B9", "D9", "E9", "F9", "G9", "I9", "B27"}.Select(Function(a) Zelle(b, a)))
                     Assert.Equal("", f.txt_pp_seriennummer.Text & f.txt_pp_stellkraft_zu.Text & f.txt_pp_prüfer.Text)
 
-                    ' more units of the order go into the existing report, each tester once
+                    ' more units of the order go into the existing report, each tester once, at level 4 too
+                    LevelTests.Anmelden(f, "<PASSWORD_LEVEL_4>")
                     Assert.Empty(Speichern(f, "4713", "KL"))
                     Assert.Empty(Speichern(f, "4714", "KL"))
                     b = Blatt(datei)

@@ -67,6 +67,13 @@ Public Module Ui
         obj.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(obj, value)
     End Sub
 
+    ''' <summary>Types the text into the box as the keyboard does (MaxLength and ReadOnly apply): a WM_CHAR for each character.</summary>
+    Public Sub Tippen(box As TextBoxBase, text As String)
+        For Each c In text
+            CallPrivate(box, "WndProc", Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero))
+        Next
+    End Sub
+
     Public Sub Click(obj As Object, handler As String)
         CallPrivate(obj, handler, obj, EventArgs.Empty)
     End Sub

@@ -33,6 +33,9 @@ Public Class StationTests
 
     Private Shared Function Station() As MELRETIX_Pruefung
         Dim s = MyProject.Forms.MELRETIX_Pruefung
+        ' the service window's torque meter may have used this form's gauge port and left it open (KraftMessen
+        ' does on its time limit); the station's start names that port, which a user's station finds closed
+        s.MSCommTorque.Close()
         s.Show()
         Pump(500)
         Return s

@@ -42,7 +42,6 @@ Public Class StationTests
     End Function
 
     Private Shared Sub Schliessen()
-        MyProject.Forms.MELRETIX_Pruefung = Nothing
         StartTests.Schliessen()
     End Sub
 

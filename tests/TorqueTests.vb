@@ -7,15 +7,12 @@ Public Class TorqueTests
     Private Shared Function Fenster(kraft As String) As MELRETIX
         MySettings.Default.DefaultPortTorque = "5"
         IO.File.WriteAllText("force.txt", kraft)
-        ' a fresh station form, watched by this window only
-        MyProject.Forms.MELRETIX_Pruefung = Nothing
         Return StartTests.Fenster()
     End Function
 
     Private Shared Sub Schliessen()
         IO.File.Delete("force.txt")
         StartTests.Schliessen()
-        MyProject.Forms.MELRETIX_Pruefung = Nothing
     End Sub
 
     <Fact>

@@ -4,7 +4,8 @@ Public Module SerialPortEvents
 
     ''' <summary>
     ''' Starts watching the port. Does nothing where the runtime raises DataReceived itself (not Mono).
-    ''' The port may be opened and closed any number of times; watching ends when it is disposed.
+    ''' The port may be opened and closed any number of times; it is read only while it is open. Mono raises no
+    ''' Disposed for a SerialPort, so the watcher of a disposed port goes on: close a port that is done with.
     ''' </summary>
     Public Sub Watch(port As System.IO.Ports.SerialPort)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub

@@ -27,8 +27,7 @@ Partial Public Class MELRETIX
 
     Private Sub PrintToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         ' Any runtime error jumps to err_abort. Normal completion also falls through to that label
-        ' with Err.Number 0. Every error ends the sub without a message, not only the aborted
-        ' dialog.
+        ' with Err.Number 0. An error is shown there, so a failed print does not pass unnoticed.
         On Error GoTo err_abort
 
         Dim i As Integer
@@ -265,6 +264,7 @@ Partial Public Class MELRETIX
 ' here as well.
 err_abort:
         If Err.Number = 32755 Then Exit Sub             ' Dialog aborted...
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description, If(language = "deutsch", "Fehler", "error"))
 
     End Sub
 
@@ -309,6 +309,7 @@ err_abort:
         If Val(txt_rx(100).Text) = 2 Then
             diag2.Printing.PrintPaint(e.Graphics, R3)
         End If
+        font0.Dispose()
 
     End Sub
 
@@ -319,10 +320,9 @@ err_abort:
     Private Sub cmd_set_vk_Click_1(sender As System.Object, e As System.EventArgs) Handles cmd_set_vk.Click
         ' The counter is reset before the timer starts, so every press begins a new count.
         timer_set_vk_counter = 0
-        ' The timer starts only when txt_rx(100) is 2. The text is converted to a number for this
-        ' comparison, so non-numeric text raises an exception here, unlike the Val() calls used
-        ' elsewhere.
-        If txt_rx(100).Text = 2 Then TimerSet_VK.Enabled = True
+        ' The timer starts only when txt_rx(100) is 2. Val gives 0 for the empty field before the
+        ' first frame, so the button then does nothing.
+        If Val(txt_rx(100).Text) = 2 Then TimerSet_VK.Enabled = True
 
     End Sub
     ''' <summary>

@@ -90,8 +90,9 @@ Partial Public Class MELRETIX
                             read_txt5.Text = CSVEmpfangsVariablen(6)
                             read_txt6.Text = CSVEmpfangsVariablen(7)
                             read_txt7.Text = CSVEmpfangsVariablen(8)
-                            ' Only "1" or "2" set the text. Any other value leaves the previous
-                            ' text, which is then compared with the board.
+                            ' Only "1" or "2" set the text. Any other value leaves it empty, so
+                            ' no earlier file's board type is compared with the board.
+                            txt_dataset_board_csv.Text = ""
                             If Replace(csv_lese_spalten_2(105), " ", "") = "1" Then txt_dataset_board_csv.Text = "not galvanically isolated"
                             If Replace(csv_lese_spalten_2(105), " ", "") = "2" Then txt_dataset_board_csv.Text = "galvanically isolated"
                             txt_dataset_serialnumber_csv.Text = read_txt6.Text
@@ -200,9 +201,12 @@ Partial Public Class MELRETIX
     ''' </summary> 
     Private Sub MSCommPC_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles MSCommPC.DataReceived
         ' DataReceived runs on a secondary thread. buffer_pc is appended here, and the timers read
-        ' and clear it on the UI thread. Any incoming bytes reset Verbunden_Timeout.
+        ' and clear it on the UI thread, both under the lock on MSCommPC, so no bytes are lost
+        ' between a parse and the clearing. Any incoming bytes reset Verbunden_Timeout.
         Try
-            buffer_pc = buffer_pc + MSCommPC.ReadExisting
+            SyncLock MSCommPC
+                buffer_pc = buffer_pc + MSCommPC.ReadExisting
+            End SyncLock
             Verbunden_Timeout = 0
             rx = -1
             blink_count = 0
@@ -363,77 +367,79 @@ Error_:
 
         Dim schrittzahl As Integer
 
-        If buffer_pc <> "" Then
-            unterbrochen_count = 0
-            enable_speichern_in_file = True
-            buffer_pc = buffer_pc.Replace(" ", "")
-            buffer_pc = buffer_pc.Replace("~", "")
-            rx_values = Split(buffer_pc, "|")
+        SyncLock MSCommPC
+            If buffer_pc <> "" Then
+                unterbrochen_count = 0
+                enable_speichern_in_file = True
+                buffer_pc = buffer_pc.Replace(" ", "")
+                buffer_pc = buffer_pc.Replace("~", "")
+                rx_values = Split(buffer_pc, "|")
 
-            '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
-            If rx_values.Length = 129 Or rx_values.Length >= 130 Then
-                '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
-                show_msgbox_when_firmware_old = 1
+                '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
+                If rx_values.Length = 129 Or rx_values.Length >= 130 Then
+                    '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
+                    show_msgbox_when_firmware_old = 1
 
-                ' Field 0 is whatever precedes the first "|", so field i goes to txt_rx(i - 1).
-                ' Fields 1 to 127 are read, which the 129-field minimum covers. Entries are
-                ' changed in place, so the calculations below see comma decimals and depend on the
-                ' current culture when converted.
-                For schrittzahl = 0 To 126
-                    rx_values(schrittzahl + 1) = rx_values(schrittzahl + 1).Replace(".", ",")
-                    ' Field 41 (firmware) has its periods turned into commas and then into
-                    ' underscores, e.g. "01.31.24" becomes "01_31_24".
-                    If schrittzahl = 40 Then rx_values(schrittzahl + 1) = rx_values(schrittzahl + 1).Replace(",", "_") 'Firmwareversion
-                    txt_rx(schrittzahl).Text = rx_values(schrittzahl + 1)
-                Next
+                    ' Field 0 is whatever precedes the first "|", so field i goes to txt_rx(i - 1).
+                    ' Fields 1 to 127 are read, which the 129-field minimum covers. Entries are
+                    ' changed in place, so the calculations below see comma decimals and depend on the
+                    ' current culture when converted.
+                    For schrittzahl = 0 To 126
+                        rx_values(schrittzahl + 1) = rx_values(schrittzahl + 1).Replace(".", ",")
+                        ' Field 41 (firmware) has its periods turned into commas and then into
+                        ' underscores, e.g. "01.31.24" becomes "01_31_24".
+                        If schrittzahl = 40 Then rx_values(schrittzahl + 1) = rx_values(schrittzahl + 1).Replace(",", "_") 'Firmwareversion
+                        txt_rx(schrittzahl).Text = rx_values(schrittzahl + 1)
+                    Next
 
-                ' Replaces the raw text the loop put into txt_rx(30). For example, 2048 * 46 /
-                ' 4096 = 23.
-                txt_rx(30).Text = Math.Round(rx_values(31) * 46 / 4096, 0)
-                ' Percentage of field 58 over field 59, e.g. 50 / 200 gives 25.
-                txt_rx(58).Text = Math.Round(100 * rx_values(58) / rx_values(59), 0)
-                ' Field 58 scaled, e.g. 2048 * 1700 / 4096 = 850. This overwrites the raw value
-                ' shown in txt_rx(57).
-                txt_rx(57).Text = Math.Round(rx_values(58) * 1700 / 4096, 0)
+                    ' Replaces the raw text the loop put into txt_rx(30). For example, 2048 * 46 /
+                    ' 4096 = 23.
+                    txt_rx(30).Text = Math.Round(rx_values(31) * 46 / 4096, 0)
+                    ' Percentage of field 58 over field 59, e.g. 50 / 200 gives 25.
+                    txt_rx(58).Text = Math.Round(100 * rx_values(58) / rx_values(59), 0)
+                    ' Field 58 scaled, e.g. 2048 * 1700 / 4096 = 850. This overwrites the raw value
+                    ' shown in txt_rx(57).
+                    txt_rx(57).Text = Math.Round(rx_values(58) * 1700 / 4096, 0)
 
-            ElseIf rx_values.Length = 114 And show_msgbox_when_firmware_old = 1 Then
-                If rx_values(41).Contains("01.31.22") Or rx_values(41).Contains("01.31.23") Then
-                    txt_rx(40).Text = rx_values(41)
-                    show_msgbox_counter += 1
-                    If show_msgbox_counter > 5 Then
-                        show_msgbox_counter = 0
-                        show_msgbox_when_firmware_old = 2
-                        If language = "english" Then
-                            MsgBox("no communication possible. firmwareversion: " & rx_values(41) & " is older than V1.31.24!")
-                        End If
-                        If language = "deutsch" Then
-                            MsgBox("Kommunikatio nicht möglich. Firmwareversion: " & rx_values(41) & " ist älter als V1.31.24!")
+                ElseIf rx_values.Length = 114 And show_msgbox_when_firmware_old = 1 Then
+                    If rx_values(41).Contains("01.31.22") Or rx_values(41).Contains("01.31.23") Then
+                        txt_rx(40).Text = rx_values(41)
+                        show_msgbox_counter += 1
+                        If show_msgbox_counter > 5 Then
+                            show_msgbox_counter = 0
+                            show_msgbox_when_firmware_old = 2
+                            If language = "english" Then
+                                MsgBox("no communication possible. firmwareversion: " & rx_values(41) & " is older than V1.31.24!")
+                            End If
+                            If language = "deutsch" Then
+                                MsgBox("Kommunikatio nicht möglich. Firmwareversion: " & rx_values(41) & " ist älter als V1.31.24!")
+                            End If
+
                         End If
 
                     End If
 
                 End If
 
-            End If
-
-            ' Only frames of exactly 131 fields carry this value. For example, 3 gives 25 + 75 =
-            ' 100. Str adds a leading space, so the text reads " 100%".
-            If rx_values.Length = 131 Then
-                If rx_values(129) < 10 Then
-                    'Quick Start: von 25% auf 125%, 100% Zeiterhöhung
-                    Stellgeschwindigkeit.Text = Str(25 + 25 * rx_values(129)) & "%"
+                ' Only frames of exactly 131 fields carry this value. For example, 3 gives 25 + 75 =
+                ' 100. Str adds a leading space, so the text reads " 100%".
+                If rx_values.Length = 131 Then
+                    If rx_values(129) < 10 Then
+                        'Quick Start: von 25% auf 125%, 100% Zeiterhöhung
+                        Stellgeschwindigkeit.Text = Str(25 + 25 * rx_values(129)) & "%"
+                    End If
                 End If
+
+                ' Cleared after each parse, so an empty buffer on the next tick means nothing arrived
+                ' in between.
+                buffer_pc = ""
+
+                If Timer_enable_write_to_actuator.Enabled = False Then
+                    Timer_enable_write_to_actuator.Enabled = True
+                End If
+
             End If
-
-            ' Cleared after each parse, so an empty buffer on the next tick means nothing arrived
-            ' in between.
-            buffer_pc = ""
-
-            If Timer_enable_write_to_actuator.Enabled = False Then
-                Timer_enable_write_to_actuator.Enabled = True
-            End If
-
-        End If
+        End SyncLock
         ' Any error from here on jumps to the end. This skips the timeout check and the stored
         ' Alive colour for this tick.
         On Error GoTo Error_
@@ -471,6 +477,13 @@ Error_:
         End If
         last_alive_color = Alive.BackColor
 Error_:
+        ' An error while debug data is read would leave polling off for good, with no handshake
+        ' running either: it is switched on again, so the next tick polls or falls back to the
+        ' handshake.
+        If Err.Number <> 0 And ReadDebugInfoFlag And Not Timer_Verbinden.Enabled Then
+            ReadDebugInfoFlag = False
+            Timer_Variablenanforderung.Enabled = True
+        End If
     End Sub
 
 End Class

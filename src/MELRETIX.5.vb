@@ -83,6 +83,7 @@ Partial Public Class MELRETIX
                         If language = "deutsch" Then
                             MessageBox.Show("Bitte Drehmomentwerte bis maximal 4050 eingeben", "Überlauffehler")
                         End If
+                        Exit Sub
                     End If
                 End If
             Else
@@ -92,16 +93,18 @@ Partial Public Class MELRETIX
                 If language = "deutsch" Then
                     MessageBox.Show("Bitte nur Zahlen eingeben", "Eingabefehler")
                 End If
+                Exit Sub
             End If
 
-            ' From here on everything runs for any click that gets past the serial number check,
-            ' whether or not the torque input was accepted.
+            ' From here on everything runs only for accepted torque input; a rejected one leaves
+            ' the hold values, the change flags and the serial list for the corrected retry.
             txtDrehmomentOben.BackColor = Color.White
             txtDrehmomentUnten.BackColor = Color.White
             comboxSoftwareSchalter.BackColor = Color.White
 
             txt_pp_betriebsauftrags_nummer.Text = txt_betriebsauftrags_nummer.Text
-            txt_pp_seriennummer.Text = cmb_seriennummer_liste.Text
+            ' The serial number that Timer_Übertragen sends: typed at level 4, else from the list.
+            txt_pp_seriennummer.Text = If(sec_level = 4, txt_serialnumber.Text, cmb_seriennummer_liste.Text)
 
             ' The list stays disabled after the click. Nothing in this handler enables it again.
             cmb_seriennummer_liste.Enabled = False

@@ -24,12 +24,15 @@ Partial Public Class MELRETIX
         buffer_pc = ""
 
         MSCommPC.Write("DBGSND" & vbCr)
+        ' A board that does not answer, or answers short, ends the wait after five seconds.
+        Dim warten_bis As Date = Now.AddSeconds(5)
 
         ' Waits for the first character only, because the count it holds sets the full length to
         ' wait for.
-        While Len(buffer_pc) = 0
+        While Len(buffer_pc) = 0 And Now < warten_bis
             Application.DoEvents()
         End While
+        If Len(buffer_pc) = 0 Then Exit Sub
 
         'Aufbau der Antwort:
         'Byte 0:                        <-   Gesamt-Linienanzahl
@@ -39,9 +42,10 @@ Partial Public Class MELRETIX
 
         ' The first character holds the record count and each record has 9 bytes after it, so 3
         ' records need 28 characters before parsing may start.
-        While Len(buffer_pc) < linien_anzahl * 9 + 1
+        While Len(buffer_pc) < linien_anzahl * 9 + 1 And Now < warten_bis
             Application.DoEvents()
         End While
+        If Len(buffer_pc) < linien_anzahl * 9 + 1 Then Exit Sub
 
         debug_buffer = ""
 
@@ -705,9 +709,13 @@ ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
         ' Check1 is only ever set here, never cleared. It can only be cleared by hand or by a
         ' change of the serial number.
         If Val(txt_rx(25).Text) = "1" Then Check1.Checked = True
-        ' Check0 follows only the 200 to 1000 and 5000 to 5800 limits, independent of bit0.
-        If Val(txtMinWerk.Text) < 200 Or Val(txtMinWerk.Text) > 1000 Or Val(txtMaxWerk.Text) < 5000 Or Val(txtMaxWerk.Text) > 5800 Then Check0.Checked = False
-        If Val(txtMinWerk.Text) >= 200 And Val(txtMinWerk.Text) <= 1000 And Val(txtMaxWerk.Text) >= 5000 And Val(txtMaxWerk.Text) <= 5800 Then Check0.Checked = True
+        ' Check0 follows the limits of txtMinWerk_TextChanged and txtMaxWerk_TextChanged: at
+        ' bit0 = 10 800 to 1600 and 4000 to 4800, otherwise 200 to 1000 and 5000 to 5800.
+        Dim bit0 As Integer = Val(txt_rx(20).Text) + Val(txt_rx(19).Text) * 2 + Val(txt_rx(18).Text) * 4 + Val(txt_rx(17).Text) * 8
+        Dim min_unten As Integer = If(bit0 = 10, 800, 200), min_oben As Integer = If(bit0 = 10, 1600, 1000)
+        Dim max_unten As Integer = If(bit0 = 10, 4000, 5000), max_oben As Integer = If(bit0 = 10, 4800, 5800)
+        If Val(txtMinWerk.Text) < min_unten Or Val(txtMinWerk.Text) > min_oben Or Val(txtMaxWerk.Text) < max_unten Or Val(txtMaxWerk.Text) > max_oben Then Check0.Checked = False
+        If Val(txtMinWerk.Text) >= min_unten And Val(txtMinWerk.Text) <= min_oben And Val(txtMaxWerk.Text) >= max_unten And Val(txtMaxWerk.Text) <= max_oben Then Check0.Checked = True
 
         If wert_1_übernommen = True Then Prüfpunkt3.BackColor = Drawing.Color.Green
         If wert_1_übernommen = False Then Prüfpunkt3.BackColor = Drawing.Color.Red
@@ -718,13 +726,14 @@ ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
         If wert_3_übernommen = True Then Prüfpunkt6.BackColor = Drawing.Color.Green
         If wert_3_übernommen = False Then Prüfpunkt6.BackColor = Drawing.Color.Red
 
-        ' Prüfpunkt9 turns green and saving is enabled only when all points 0 to 8 are green.
+        ' Prüfpunkt9 turns green and saving is enabled only while all points 0 to 8 are green.
         If Prüfpunkt0.BackColor = Drawing.Color.Green And Prüfpunkt1.BackColor = Drawing.Color.Green And Prüfpunkt2.BackColor = Drawing.Color.Green And Prüfpunkt3.BackColor = Drawing.Color.Green And Prüfpunkt4.BackColor = Drawing.Color.Green And Prüfpunkt5.BackColor = Drawing.Color.Green And Prüfpunkt6.BackColor = Drawing.Color.Green And Prüfpunkt7.BackColor = Drawing.Color.Green And Prüfpunkt8.BackColor = Drawing.Color.Green Then
             Prüfpunkt9.BackColor = Drawing.Color.Green
             cmd_protokoll_speichern.Enabled = True
         End If
         If Prüfpunkt0.BackColor = Drawing.Color.Red Or Prüfpunkt1.BackColor = Drawing.Color.Red Or Prüfpunkt2.BackColor = Drawing.Color.Red Or Prüfpunkt3.BackColor = Drawing.Color.Red Or Prüfpunkt4.BackColor = Drawing.Color.Red Or Prüfpunkt5.BackColor = Drawing.Color.Red Or Prüfpunkt6.BackColor = Drawing.Color.Red Or Prüfpunkt7.BackColor = Drawing.Color.Red Or Prüfpunkt8.BackColor = Drawing.Color.Red Then
             Prüfpunkt9.BackColor = Drawing.Color.Red
+            cmd_protokoll_speichern.Enabled = False
         End If
 
     End Sub

@@ -43,9 +43,13 @@ L0:
             End If
             If Err.Number = 57 Then
 
-                ' Code 57 only greys the torque port box when the dialog shows the torque label.
+                ' Code 57 (a port that cannot be opened) greys the torque port box when the dialog
+                ' shows the torque label, and tells of the PC port when it shows the PC label.
                 If lb1.Text = "Torquemeter-Portnumber:" Or lb1.Text = "Kraftmesser-Portnummer:" Then
                     MELRETIX.txt_com_torque_port.BackColor = System.Drawing.Color.Gray
+                End If
+                If lb1.Text = "PC-Portnummer:" Or lb1.Text = "pc-portnumber:" Then
+                    MsgBox("Port could not be opened. Please check the portnumber and try again!", MsgBoxStyle.Information)
                 End If
             End If
 

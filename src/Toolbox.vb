@@ -149,6 +149,8 @@ Module Toolbox
         Dim Pruefsumme As Long
         Dim Befehl As Long
         Pruefsumme = (CLng(c1) + CLng(c2) + CLng(c3) + CLng(c4) + CLng(c5) + CLng(c6) + CLng(c7) + CLng(c8)) And 127
+        ' c9 is the check byte: a message that does not match it is dropped.
+        If Pruefsumme <> c9 Then Exit Sub
         ' Bits 6 down to 0 of c1 mark c2 to c8 as sent inverted. With c1 = 8 and c5 = 250, c5
         ' becomes 5. This runs before c4 is read because c4 can be flagged too.
         If (c1 And 64) > 0 Then c2 = CByte(255 - c2)

@@ -50,6 +50,8 @@ Public Class BoardTests
                     Assert.True(WaitFor(Function() Rx(f)(45).Text = "555111" AndAlso Rx(f)(39).Text = "2", 25000))
                     Assert.Equal("2100", Rx(f)(59).Text)
                     Assert.Equal("1900", Rx(f)(60).Text)
+                    ' at level 4 the report takes the typed serial number that was sent
+                    Assert.Equal("555111", f.txt_pp_seriennummer.Text)
                 Finally
                     StartTests.Schliessen()
                 End Try
@@ -108,31 +110,41 @@ Public Class BoardTests
     End Sub
 
     <Fact>
-    Public Sub ReadDebugInfo_FillsTheLog()
+    Public Sub ReadDebugInfo_FillsTheLog_AndGivesUpWhenTheBoardDoesNotAnswer()
         Run(Sub()
+                Dim board = IO.File.ReadAllText("board.pid").Trim()
                 Try
                     Dim f = Verbunden(3)
-                    ' the read waits without a time limit: should the reply get lost, fill the buffer so the test ends
-                    Dim verloren As Boolean = False
-                    Dim wache As New System.Windows.Forms.Timer With {.Interval = 20000}
+                    ' the board stops answering: the read ends on its time limit and the link is sought again
+                    Dim haengt As Boolean = False
+                    Dim wache As New System.Windows.Forms.Timer With {.Interval = 15000}
                     AddHandler wache.Tick, Sub()
-                                               verloren = True
+                                               ' a read that waits on: the buffer is filled, so the test fails instead of hanging
+                                               haengt = True
                                                SetField(f, "buffer_pc", New String("x"c, 3000))
                                            End Sub
+                    Process.Start("kill", "-STOP " & board).WaitForExit()
+                    wache.Start()
+                    Click(f, "ReadDebugInfo_Click")
+                    WaitFor(Function() Not CBool(GetField(f, "ReadDebugInfoFlag")), 12000)
+                    wache.Stop()
+                    Assert.False(haengt)
+                    Assert.True(WaitFor(Function() f.Timer_Verbinden.Enabled, 3000))
+                    Process.Start("kill", "-CONT " & board).WaitForExit()
+                    Assert.True(WaitFor(Function() Not f.Timer_Verbinden.Enabled AndAlso f.lbl_verbunden_0.Text = "PC connected", 30000))
+                    Pump(1500)
+
+                    ' a reply that meets the tail of a late frame is cut short (the count is read from the
+                    ' wrong byte) and ends on the time limit; the job is asked again then
                     Dim ok As Boolean = False
-                    ' a reply that meets the tail of a late frame is lost (the code waits for a count it
-                    ' read from the wrong byte); the job is asked again then
                     For versuch = 1 To 3
-                        verloren = False
-                        wache.Stop()
-                        wache.Start()
                         Click(f, "ReadDebugInfo_Click")
-                        ok = WaitFor(Function() verloren OrElse Application.OpenForms.OfType(Of Log).Any(Function(l) l.Visible AndAlso l.Controls.OfType(Of TextBox).Any(Function(t) t.Text.Length > 20)), 25000) AndAlso Not verloren
+                        ok = WaitFor(Function() Application.OpenForms.OfType(Of Log).Any(Function(l) l.Visible AndAlso l.Controls.OfType(Of TextBox).Any(Function(t) t.Text.Length > 20)), 10000)
                         If ok Then Exit For
                     Next
-                    wache.Stop()
                     Assert.True(ok)
                 Finally
+                    Process.Start("kill", "-CONT " & board).WaitForExit()
                     StartTests.Schliessen()
                 End Try
             End Sub)

@@ -42,12 +42,18 @@ Public Class ReportTests
                 Dim ordner = CsvTests.Ordner()
                 Dim f = Fenster(ordner)
                 Try
-                    ' the serial chosen from the order's list goes into the report (not its index)
+                    ' the serial chosen from the order's list goes into the report (not its index), once the
+                    ' torque input is accepted (no softswitch: the transfer itself stops at once)
                     f.txt_betriebsauftrags_nummer.Text = "A100"
                     f.cmb_seriennummer_liste.Items.AddRange({"4711", "4712"})
                     f.cmb_seriennummer_liste.SelectedIndex = 1
                     f.txtDrehmomentOben.Text = "x"
                     Answering(Sub() Click(f, "cmdübertragen_Click"), "OK")
+                    Assert.Equal("", f.txt_pp_seriennummer.Text)
+                    Assert.True(f.cmb_seriennummer_liste.Enabled)
+                    f.txtDrehmomentOben.Text = "2000" : f.txtDrehmomentUnten.Text = "1900"
+                    f.comboxSoftwareSchalter.SelectedIndex = -1
+                    Click(f, "cmdübertragen_Click")
                     Assert.Equal("4712", f.txt_pp_seriennummer.Text)
                     Assert.Equal("A100", f.txt_pp_betriebsauftrags_nummer.Text)
 
@@ -67,6 +73,13 @@ Public Class ReportTests
                     Assert.Equal({"A100", "4712", "OK", "2.50", "2.60", "OK", "1.20", "OK", "MM"},
                                  {"E2", "A9", "B9", "D9", "E9", "F9", "G9", "I9", "B27"}.Select(Function(a) Zelle(b, a)))
                     Assert.Equal("", f.txt_pp_seriennummer.Text & f.txt_pp_stellkraft_zu.Text & f.txt_pp_prüfer.Text)
+
+                    ' at switch bits 1010 (rx 17 to 20) the factory calibration passes within 800-1600 and 4000-4800
+                    Dim rx = DirectCast(GetField(f, "txt_rx"), TextBox())
+                    rx(17).Text = "1" : rx(18).Text = "0" : rx(19).Text = "1" : rx(20).Text = "0"
+                    f.txtMaxWerk.Text = "4500" : f.txtMinWerk.Text = "1200"
+                    CallPrivate(f, "Timer_Prüfprotokoll_Tick", f, EventArgs.Empty)
+                    Assert.True(f.Check0.Checked)
 
                     ' more units of the order go into the existing report, each tester once, at level 4 too
                     LevelTests.Anmelden(f, "<PASSWORD_LEVEL_4>")

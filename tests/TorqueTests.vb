@@ -71,10 +71,16 @@ Public Class TorqueTests
                     Assert.True(f.Torque_Blink.Enabled)
                     Click(f, "TorquemeterPortnumberToolStripMenuItem_Click")
                     Assert.Equal("49", MyProject.Forms.Settings.txt_settings.Text)
+                    ' a PC port that cannot be opened is told of
+                    Click(f, "COMToolStripMenuItem_Click")
+                    MyProject.Forms.Settings.txt_settings.Text = "48"
+                    Dim boxen = Answering(Sub() Click(MyProject.Forms.Settings, "cmd_save_pc_com_Click"), "OK")
+                    Assert.Contains("could not be opened", boxen.Single())
                     ' the number survives a restart
                     f.Close()
                     Assert.Equal("49", MySettings.Default.DefaultPortTorque)
                 Finally
+                    MySettings.Default.DefaultPort = "4"
                     MySettings.Default.DefaultPortTorque = "5"
                     MySettings.Default.Save()
                     Schliessen()

@@ -94,6 +94,7 @@ Partial Public Class MELRETIX_Pruefung
         X = MELRETIX.MELRETIX_Set_Sollwert(wert)
 
         If X = 0 Then
+            IstWertTimer.Enabled = False
             Exit Function
         End If
 
@@ -181,6 +182,7 @@ Partial Public Class MELRETIX_Pruefung
         MSCommTorque.Write("TA$")
         Do
             If KraftMessTimerCount > 30 Then
+                MSCommTorque.Close()
                 Exit Function
             End If
             Application.DoEvents()

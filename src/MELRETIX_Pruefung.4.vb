@@ -117,7 +117,7 @@ Partial Public Class MELRETIX_Pruefung
                 Pruefprogrammnummer = StringTeilen(Zeile, ";")
                 ' Rows whose description fails CheckArtikelnummer are neither written nor marked.
                 If CheckArtikelnummer(ArtikelBeschreibung) Then
-                    If ProzessKlasse = 146484 Then
+                    If Val(ProzessKlasse) = 146484 Then
                         ProzessKlasse = "146484"
                     End If
                     ' Rows with serial number 0 get no job file and no marker, so they are read
@@ -321,8 +321,7 @@ Partial Public Class MELRETIX_Pruefung
 
     End Function
     Private Sub Step3_Click(sender As Object, e As EventArgs) Handles Step3.Click
-        Kraftmessung_bei_fahrt_nach_oben()
-        Step3.BackColor = Grün.BackColor
+        If Kraftmessung_bei_fahrt_nach_oben() = 1 Then Step3.BackColor = Grün.BackColor
 
     End Sub
     Private Function Kraftmessung_bei_fahrt_nach_unten() As Long
@@ -395,8 +394,7 @@ Partial Public Class MELRETIX_Pruefung
         Kraftmessung_bei_fahrt_nach_unten = 1
     End Function
     Private Sub Step4_Click(sender As Object, e As EventArgs) Handles Step4.Click
-        Kraftmessung_bei_fahrt_nach_unten()
-        Step4.BackColor = Grün.BackColor
+        If Kraftmessung_bei_fahrt_nach_unten() = 1 Then Step4.BackColor = Grün.BackColor
 
     End Sub
     Private Function Step5_Ausfuehren() As Long
@@ -444,7 +442,8 @@ Partial Public Class MELRETIX_Pruefung
         ' Dir returns only the first .am1 match in the folder.
         File = Dir(Path + "\*.am1")
         SourceFile = Path + "\" + File
-        If Dir(SourceFile) <> "" Then
+        ' Without an .am1 file SourceFile names the folder itself, which must not count.
+        If File <> "" And Dir(SourceFile) <> "" Then
             CheckKundendatensatz = True
         Else
             CheckKundendatensatz = False

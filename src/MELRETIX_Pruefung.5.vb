@@ -344,9 +344,11 @@ Partial Public Class MELRETIX_Pruefung
     End Sub
 
     Private Sub LockFileServer()
-        ' The lock is the existence of the file, and its content does not matter. Appending
-        ' creates the file when it is missing.
-        FileAppend(Path_Locked_File, "Locked")
+        ' The lock is the existence of the file, and its content does not matter. CreateNew
+        ' throws an IOException when another station has made the file in the meantime.
+        Using Sperre As New StreamWriter(New FileStream(Path_Locked_File, FileMode.CreateNew))
+            Sperre.WriteLine("Locked")
+        End Using
     End Sub
     Private Sub UnLockFileServer()
         If (File.Exists(Path_Locked_File)) Then
@@ -367,15 +369,26 @@ Partial Public Class MELRETIX_Pruefung
             Info("Bitte später", "Nochmal probieren...")
             Exit Sub
         End If
-        ' The lock is set before the folder is read, and this method does not release it.
-        LockFileServer()
+        ' The lock is set before the folder is read, and this method releases it only when the
+        ' read fails. A station that took the lock since the check above is refused the same way.
+        Try
+            LockFileServer()
+        Catch ex As IOException
+            Info("Bitte später", "Nochmal probieren...")
+            Exit Sub
+        End Try
         PleaseWait("Aufträge suchen...")
         ' DoEvents lets the wait message repaint between the slow steps. A second click handled
         ' here finds the lock file and stops at the check above.
         Application.DoEvents()
-        LeseEKSDatei()
-        Application.DoEvents()
-        AuftraegeEinlesen()
+        Try
+            LeseEKSDatei()
+            Application.DoEvents()
+            AuftraegeEinlesen()
+        Catch
+            UnLockFileServer()
+            Throw
+        End Try
         Application.DoEvents()
         PleaseWaitOff()
         AuswahlGrid_Loeschen()

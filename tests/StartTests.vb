@@ -20,9 +20,6 @@ Public Class StartTests
         ' and its DataReceived watcher would take the board's replies from every later window
         Dim standard = TryCast(GetField(MyProject.Forms, "m_MELRETIX"), MELRETIX)
         If standard IsNot Nothing Then standard.MSCommPC.Close()
-        ' the same for the station form's gauge port, which KraftMessen leaves open on its time limit
-        Dim station = TryCast(GetField(MyProject.Forms, "m_MELRETIX_Pruefung"), MELRETIX_Pruefung)
-        If station IsNot Nothing Then station.MSCommTorque.Close()
         MyProject.Forms.MELRETIX_Pruefung = Nothing
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             ' Mono leaves a disposed form's port open, and a second reader would take the board's replies

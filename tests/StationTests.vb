@@ -33,9 +33,6 @@ Public Class StationTests
 
     Private Shared Function Station() As MELRETIX_Pruefung
         Dim s = MyProject.Forms.MELRETIX_Pruefung
-        ' the service window's torque meter may have used this form's gauge port and left it open (KraftMessen
-        ' does on its time limit); the station's start names that port, which a user's station finds closed
-        s.MSCommTorque.Close()
         s.Show()
         Pump(500)
         Return s
@@ -120,6 +117,8 @@ Public Class StationTests
         Run(Sub()
                 Dateien()
                 File.Delete("Fileserver/Kundendaten/4711 10.0/x.am1")
+                ' another file in the customer's folder is not a dataset
+                File.WriteAllText("Fileserver/Kundendaten/4711 10.0/notiz.txt", "")
                 Dim s = Station()
                 Try
                     Assert.Equal({"Kundendatensatz nicht vorhanden!!!"}, MitOk(s, Sub() Click(s, "Step1_Click")))

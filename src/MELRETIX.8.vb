@@ -611,9 +611,9 @@ ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
 
         ' The counter restarts at 0 so every press sends v0 to v10 again from the start.
         timer_set_vk_counter = 0
-        ' The text is converted to a number for the comparison, so text that is not numeric raises
-        ' an exception. The sequence only starts when the value is 2.
-        If txt_rx(100).Text = 2 Then
+        ' Val gives 0 for the empty field before the first frame. The sequence only starts when the
+        ' value is 2.
+        If Val(txt_rx(100).Text) = 2 Then
             TimerSet_VK.Enabled = True
         End If
     End Sub

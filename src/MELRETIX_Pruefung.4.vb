@@ -92,62 +92,67 @@ Partial Public Class MELRETIX_Pruefung
         EKSFile = AppPath() + "\Betriebsauftrag.csv"
         FileHandle = File.OpenText(EKSFile)
         Zeile = ""
-        Do
-            Zeile = FileHandle.ReadLine
-            If Not Zeile Is Nothing Then
-                Zeile = Trim(Zeile)
-                ' Expected column order: process class; order number (part before "_"); position
-                ' (part before "."); article number; description; quantity; one ignored field;
-                ' serial number; process-in-order number; test program number.
-                tmp = StringTeilen(Zeile, ";")
-                Dim ProzessKlasse, OrderNummer As String
-                ProzessKlasse = tmp
-                tmp = StringTeilen(Zeile, ";")
-                tmp = StringTeilen(tmp, "_")
-                OrderNummer = tmp
-                tmp = StringTeilen(Zeile, ";")
-                tmp = StringTeilen(tmp, ".")
-                Position = tmp
-                ArtikelNummer = Val(StringTeilen(Zeile, ";"))
-                ArtikelBeschreibung = StringTeilen(Zeile, ";")
-                Menge = StringTeilen(Zeile, ";")
-                tmp = StringTeilen(Zeile, ";")
-                Seriennummer = Val(StringTeilen(Zeile, ";"))
-                ProzessInOrderNummer = Val(StringTeilen(Zeile, ";"))
-                Pruefprogrammnummer = StringTeilen(Zeile, ";")
-                ' Rows whose description fails CheckArtikelnummer are neither written nor marked.
-                If CheckArtikelnummer(ArtikelBeschreibung) Then
-                    If Val(ProzessKlasse) = 146484 Then
-                        ProzessKlasse = "146484"
-                    End If
-                    ' Rows with serial number 0 get no job file and no marker, so they are read
-                    ' again on every import.
-                    If (Seriennummer > 0) Then
-                        If Not EKS_Seriennummer_Schon_Vorhanden(Seriennummer) Then
-                            FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "BETRIEBSAUFTRAGSNUMMER =" & ProzessKlasse)
-                            FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "AUFTRAGSNUMMER =" & OrderNummer)
-                            FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "POSITION =" & Position)
-                            FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "ARTIKELNUMMER =" & Trim(Str(ArtikelNummer)))
-                            FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "ARTIKELBESCHREIBUNG =" & ArtikelBeschreibung)
-                            FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "SERIENNUMMER =" & Trim(Str(Seriennummer)))
-                            FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "PRÜFPROGRAMMNUMMER =" & Pruefprogrammnummer)
+        Try
+            Do
+                Zeile = FileHandle.ReadLine
+                If Not Zeile Is Nothing Then
+                    Zeile = Trim(Zeile)
+                    ' Expected column order: process class; order number (part before "_"); position
+                    ' (part before "."); article number; description; quantity; one ignored field;
+                    ' serial number; process-in-order number; test program number.
+                    tmp = StringTeilen(Zeile, ";")
+                    Dim ProzessKlasse, OrderNummer As String
+                    ProzessKlasse = tmp
+                    tmp = StringTeilen(Zeile, ";")
+                    tmp = StringTeilen(tmp, "_")
+                    OrderNummer = tmp
+                    tmp = StringTeilen(Zeile, ";")
+                    tmp = StringTeilen(tmp, ".")
+                    Position = tmp
+                    ArtikelNummer = Val(StringTeilen(Zeile, ";"))
+                    ArtikelBeschreibung = StringTeilen(Zeile, ";")
+                    Menge = StringTeilen(Zeile, ";")
+                    tmp = StringTeilen(Zeile, ";")
+                    Seriennummer = Val(StringTeilen(Zeile, ";"))
+                    ProzessInOrderNummer = Val(StringTeilen(Zeile, ";"))
+                    Pruefprogrammnummer = StringTeilen(Zeile, ";")
+                    ' Rows whose description fails CheckArtikelnummer are neither written nor marked.
+                    If CheckArtikelnummer(ArtikelBeschreibung) Then
+                        If Val(ProzessKlasse) = 146484 Then
+                            ProzessKlasse = "146484"
+                        End If
+                        ' Rows with serial number 0 get no job file and no marker, so they are read
+                        ' again on every import.
+                        If (Seriennummer > 0) Then
+                            If Not EKS_Seriennummer_Schon_Vorhanden(Seriennummer) Then
+                                FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "BETRIEBSAUFTRAGSNUMMER =" & ProzessKlasse)
+                                FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "AUFTRAGSNUMMER =" & OrderNummer)
+                                FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "POSITION =" & Position)
+                                FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "ARTIKELNUMMER =" & Trim(Str(ArtikelNummer)))
+                                FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "ARTIKELBESCHREIBUNG =" & ArtikelBeschreibung)
+                                FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "SERIENNUMMER =" & Trim(Str(Seriennummer)))
+                                FileAppend(Path_Pruefauftraege_Aktiv + "\PA_" + Trim((Str(Seriennummer))) & ".info", "PRÜFPROGRAMMNUMMER =" & Pruefprogrammnummer)
 
-                            ' The marker file is written after the job file. A later line or run
-                            ' with the same serial number is then skipped, including a duplicate
-                            ' further down in this same CSV.
-                            FileAppend(Path_EKS_schon_bearbeitet + "\PA_" + Trim((Str(Seriennummer))) & ".info", "bearbeitet")
+                                ' The marker file is written after the job file. A later line or run
+                                ' with the same serial number is then skipped, including a duplicate
+                                ' further down in this same CSV.
+                                FileAppend(Path_EKS_schon_bearbeitet + "\PA_" + Trim((Str(Seriennummer))) & ".info", "bearbeitet")
+                            Else
+                                ' Bereits vorhanden
+                            End If
                         Else
-                            ' Bereits vorhanden
+                            ' SNR=0 ==> Betriebsauftrag muss in AMSDIALOG runtergebrochen werden !!!
                         End If
                     Else
-                        ' SNR=0 ==> Betriebsauftrag muss in AMSDIALOG runtergebrochen werden !!!
+                        ' ArtikelNummer nicht bearbeiten
                     End If
-                Else
-                    ' ArtikelNummer nicht bearbeiten
                 End If
-            End If
-        Loop While Not Zeile Is Nothing
-        FileHandle.Close()
+            Loop While Not Zeile Is Nothing
+        Finally
+            ' A failed row or job file releases the local CSV all the same, so the next import can
+            ' copy over it.
+            FileHandle.Close()
+        End Try
         LeseEKSDatei_intern = 1
     End Function
 

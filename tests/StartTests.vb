@@ -58,7 +58,8 @@ Public Class StartTests
                     Assert.False(f.check_show_csv_settings.Enabled)
                     Assert.True(WaitFor(Function() MyProject.Forms.PW.Visible, 3000))
                     Assert.True(f.Timer_Prüfprotokoll.Enabled)
-                    ' the valve-curve button before any frame: nothing to send, no error
+                    ' the valve-curve button (two handlers) before any frame: nothing to send, no error
+                    Click(f, "cmd_set_vk_Click")
                     Click(f, "cmd_set_vk_Click_1")
                     Assert.False(f.TimerSet_VK.Enabled)
                     ' closing saves what the start-up reads back

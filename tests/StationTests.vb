@@ -38,10 +38,6 @@ Public Class StationTests
         Return s
     End Function
 
-    Private Shared Sub Schliessen()
-        StartTests.Schliessen()
-    End Sub
-
     ''' <summary>Presses OK on the station's overlays (Info, AllesHatGeklappt) while the body runs; returns their texts.</summary>
     Private Shared Function MitOk(s As MELRETIX_Pruefung, body As Action) As List(Of String)
         Dim gesehen As New List(Of String)
@@ -90,7 +86,7 @@ Public Class StationTests
                     Assert.False(File.Exists("Fileserver/Auftraege/Locked.info"))
                     Assert.False(Gesetzt(s.AuftragsAuswahl))
                 Finally
-                    Schliessen()
+                    StartTests.Schliessen()
                 End Try
             End Sub)
     End Sub
@@ -107,7 +103,7 @@ Public Class StationTests
                     Assert.Empty(Directory.GetFiles("Aktiver_Pruefauftrag"))
                     Assert.Equal("", s.Seriennummer.Text & s.Auftragsnummer.Text & s.Positionsnummer.Text & s.PrüfdatensatzNummer.Text)
                 Finally
-                    Schliessen()
+                    StartTests.Schliessen()
                 End Try
             End Sub)
     End Sub
@@ -127,7 +123,7 @@ Public Class StationTests
                     Assert.Equal("2.5 3 3.5", String.Join(" ", Trim(s.SollwertMin.Text), Trim(s.SollwertZiel.Text), Trim(s.SollwertMax.Text)))
                     Assert.Equal(s.Grün.BackColor, s.Step1.BackColor)
                 Finally
-                    Schliessen()
+                    StartTests.Schliessen()
                 End Try
             End Sub)
     End Sub
@@ -148,7 +144,7 @@ Public Class StationTests
                     Assert.False(Gesetzt(s.BitteWarten))
                 Finally
                     File.Delete("force.txt")
-                    Schliessen()
+                    StartTests.Schliessen()
                 End Try
             End Sub)
     End Sub
@@ -176,7 +172,7 @@ Public Class StationTests
                     Assert.Empty(Directory.GetFiles("Aktiver_Pruefauftrag"))
                     Assert.Equal("", s.Seriennummer.Text)
                 Finally
-                    Schliessen()
+                    StartTests.Schliessen()
                 End Try
             End Sub)
     End Sub
@@ -202,7 +198,7 @@ Public Class StationTests
                     Click(s, "FormOpen_Click")
                     Assert.True(fenster.Visible)
                 Finally
-                    Schliessen()
+                    StartTests.Schliessen()
                 End Try
             End Sub)
     End Sub

@@ -1,8 +1,3 @@
-Imports System.Windows
-Imports System.Threading.Thread
-Imports System.IO.Ports
-
-
 Partial Public Class MELRETIX
     Inherits System.Windows.Forms.Form
 

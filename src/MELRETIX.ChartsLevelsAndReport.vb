@@ -1,7 +1,3 @@
-Imports System.Deployment.Internal
-Imports System.Net.Sockets
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-Imports System.IO.Ports
 Imports System.IO
 
 Partial Public Class MELRETIX

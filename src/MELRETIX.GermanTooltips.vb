@@ -1,8 +1,3 @@
-Imports System.IO.Ports
-Imports System.Windows.Forms
-Imports System.Windows.Forms.DataVisualization.Charting
-
-
 Partial Public Class MELRETIX
     Inherits System.Windows.Forms.Form
 

@@ -1,9 +1,3 @@
-Imports System.Drawing.Printing
-Imports System.ComponentModel
-Imports System.Threading
-
-Imports System.Windows.Forms.DataVisualization.Charting
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class MELRETIX
     Inherits System.Windows.Forms.Form

@@ -1,8 +1,4 @@
-Imports System
 Imports System.IO
-Imports System.IO.Ports
-Imports Microsoft.Win32
-Imports System.Math
 
 Partial Public Class MELRETIX_Pruefung
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,5 @@
-Imports Toolbox
 Imports System.IO.Ports
 Imports System.IO
-Imports System.Threading
 
 Partial Public Class MELRETIX_Pruefung
     Inherits System.Windows.Forms.Form

@@ -1,10 +1,3 @@
-Imports System.Windows.Forms.DataVisualization.Charting
-Imports System.IO.Ports
-Imports System.Threading.Thread
-Imports System.ComponentModel
-Imports System.Threading
-
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MELRETIX_Pruefung
     Inherits System.Windows.Forms.Form

@@ -1,9 +1,4 @@
-Imports System
 Imports System.IO
-Imports System.IO.Ports
-Imports Microsoft.Win32
-Imports System.Math
-Imports System.Runtime.InteropServices
 Imports System.Reflection
 
 Module Toolbox

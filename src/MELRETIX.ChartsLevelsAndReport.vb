@@ -50,7 +50,7 @@ Partial Public Class MELRETIX
 
         'Kennlinie ausgeben
 
-        If Val(txt_rx(9).Text) = "1" Then 'KAP oder torque
+        If Val(txt_rx(9).Text) = 1 Then 'KAP oder torque
             diag2.Series("valvecurve").Points.Clear()
             diag2.Series("valvecurve").Points.AddXY("0", Val(txt_rx(101).Text))
             diag2.Series("valvecurve").Points.AddXY("10", Val(txt_rx(102).Text))
@@ -67,7 +67,7 @@ Partial Public Class MELRETIX
 
         ' A value of 0 plots a straight line where each output equals its position. Any other
         ' value leaves the chart as it was.
-        If Val(txt_rx(9).Text) = "0" Then
+        If Val(txt_rx(9).Text) = 0 Then
 
             diag2.Series("valvecurve").Points.Clear()
             diag2.Series("valvecurve").Points.AddXY("0", 0) 'kap

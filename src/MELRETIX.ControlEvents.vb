@@ -708,7 +708,7 @@ ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
 
         ' Check1 is only ever set here, never cleared. It can only be cleared by hand or by a
         ' change of the serial number.
-        If Val(txt_rx(25).Text) = "1" Then Check1.Checked = True
+        If Val(txt_rx(25).Text) = 1 Then Check1.Checked = True
         ' Check0 follows the limits of txtMinWerk_TextChanged and txtMaxWerk_TextChanged: at
         ' bit0 = 10 800 to 1600 and 4000 to 4800, otherwise 200 to 1000 and 5000 to 5800.
         Dim bit0 As Integer = Val(txt_rx(20).Text) + Val(txt_rx(19).Text) * 2 + Val(txt_rx(18).Text) * 4 + Val(txt_rx(17).Text) * 8

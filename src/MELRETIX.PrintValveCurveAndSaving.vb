@@ -431,9 +431,7 @@ err_abort:
         ' rx 38 ist die Anzahl der Kleinkondensator-Ladungen...kommt zu bestimmtem Zeitpunkt gleich 1
         ' wann? --> wenn die Instanz "power on" bei der MELRETIX BLOCK01 eingeleitet wird...
         If Val(rx38.Text) < 4294900000 And Val(rx38.Text) >= 0 Then
-            Dim m As Object
-            m = Val(rx38.Text)
-            power_ons = m
+            power_ons = Val(rx38.Text)
 
             If power_ons = last_power_ons + 1 Then
                 Timer_Zwischenspeichern.Enabled = True

@@ -4,8 +4,7 @@ Partial Public Class MELRETIX
     'decimal text to decimal value conversion function
     'string in which the decimal separator is „.“
     Public Function XVal(ByVal S As String) As Double
-        Dim X As String = Replace(S, ",", ".")
-        Return Val(X)
+        Return Val(Replace(S, ",", "."))
     End Function
 
 #Region "Daten übertragen"
@@ -20,11 +19,11 @@ Partial Public Class MELRETIX
         ' too.
         write_to_actuator_push_counter += 1
 
-        If sec_level <> "4" AndAlso cmb_seriennummer_liste.SelectedIndex <> -1 Then
+        If sec_level <> 4 AndAlso cmb_seriennummer_liste.SelectedIndex <> -1 Then
             lbl_write_to_actuator.Text = write_to_actuator_push_counter & " x an " & cmb_seriennummer_liste.Items(cmb_seriennummer_liste.SelectedIndex) & " geschrieben" & Chr(13) & Chr(10)
         End If
 
-        If sec_level <> "4" Then
+        If sec_level <> 4 Then
             ' This appends to whatever the label already holds. The label is only replaced above
             ' when a serial number is selected.
             lbl_write_to_actuator.Text += Chr(13) + Chr(10) + "Daten wurden noch nicht in" + Chr(13) + Chr(10) + "Datei geschrieben"
@@ -32,7 +31,7 @@ Partial Public Class MELRETIX
 
         ' The serial number is only required below security level 4. At level 4 the torque values
         ' are processed with no selection.
-        If sec_level <> "4" And cmb_seriennummer_liste.SelectedIndex = -1 Then
+        If sec_level <> 4 And cmb_seriennummer_liste.SelectedIndex = -1 Then
             ' language must be exactly "english" or "deutsch". Any other value shows no message at
             ' all, here and in the error branches below.
             If language = "english" Then

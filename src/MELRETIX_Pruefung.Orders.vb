@@ -218,7 +218,7 @@ Partial Public Class MELRETIX_Pruefung
         End If
     End Sub
     Private Sub PruefprogrammauswahlSpeichern()
-        If (Trim(PDAuswahl.Text <> "")) Then
+        If (PDAuswahl.Text <> "") Then
             FileWrite(AppPath() + "\current_pd.info", PDAuswahl.Text)
         Else
             FileWrite(AppPath() + "\current_pd.info", "")

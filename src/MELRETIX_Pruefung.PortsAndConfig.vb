@@ -57,7 +57,7 @@ Partial Public Class MELRETIX_Pruefung
         Catch ex As Exception
         End Try
 
-        If Convert.ToString(InStr(rx_drehmoment_internal, Chr(13))) <> "0" Then
+        If InStr(rx_drehmoment_internal, Chr(13)) <> 0 Then
             rx_drehmoment_internal = rx_drehmoment_internal.Replace(Chr(13), "")
             ' CR and all spaces are stripped so that Val in KraftMessen sees a bare number.
             rx_drehmoment_internal = rx_drehmoment_internal.Replace(" ", "")

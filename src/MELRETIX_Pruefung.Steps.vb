@@ -85,7 +85,6 @@ Partial Public Class MELRETIX_Pruefung
         Dim Menge As String
         Dim tmp As String
         Dim Seriennummer As Long
-        Dim BetriebsauftragsNummer As String
         Dim Position As String
         Dim ProzessInOrderNummer As Long
         Dim Pruefprogrammnummer As String
@@ -205,9 +204,6 @@ Partial Public Class MELRETIX_Pruefung
             Exit Function
         End If
         ' Prüfdatensatz von Server ins lokale Verzeichnis kopieren
-        Dim SourceFile As String
-
-        SourceFile = Path_Pruefdatensaetze_Lokal & "\PD_" + Trim(Str(Val(PrüfdatensatzNummer.Text))) & ".am1"
         PleaseWait("Prüfdatensatz laden...")
         If AbbruchFlag Then
             Exit Function
@@ -248,7 +244,6 @@ Partial Public Class MELRETIX_Pruefung
     End Sub
     Private Function Kraftmessung_bei_fahrt_nach_oben() As Long
         Dim Wert As Double
-        Dim KraftSumme As Double
         Dim RMPos As Long
         Dim NotEqualCounter As Long
 
@@ -272,7 +267,6 @@ Partial Public Class MELRETIX_Pruefung
 
         PleaseWait("Fahrt gegen Kraft (100%)")
 
-        KraftSumme = 0
         NotEqualCounter = 0
         Timer100ms = 0
 
@@ -331,7 +325,6 @@ Partial Public Class MELRETIX_Pruefung
     End Sub
     Private Function Kraftmessung_bei_fahrt_nach_unten() As Long
         Dim Wert As Double
-        Dim KraftSumme As Double
         Dim RMPos As Long
         Dim NotEqualCounter As Long
         Dim LastPos As Long
@@ -354,7 +347,6 @@ Partial Public Class MELRETIX_Pruefung
 
 
         PleaseWait("Fahrt gegen Kraft (0%)")
-        KraftSumme = 0
         NotEqualCounter = 0
         Timer100ms = 0
 
@@ -651,11 +643,8 @@ Partial Public Class MELRETIX_Pruefung
     Private Function Automatisch_Kalibrieren() As Long
 
 
-        Dim MinKraftWert As Double
-        Dim MaxKraftWert As Double
         Dim Wert As Double
         Dim AnzahlPosVersuche As Long
-        Dim SvUm50Prozent As Long
         AnzahlPosVersuche = 0
         MinWertFehler = False
         MaxWertFehler = False

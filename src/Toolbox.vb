@@ -129,11 +129,7 @@ Module Toolbox
     ''' Directory of the executing assembly, independent of the working directory.
     ''' </summary>
     Public Function AppPath()
-        Dim myAssembly As Assembly
-        myAssembly = Assembly.GetExecutingAssembly()
-        Dim myAssemblyPath As String = myAssembly.Location
-        Dim directory As String = Path.GetDirectoryName(myAssemblyPath)
-        Return directory
+        Return Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location)
     End Function
 
     ''' <summary>

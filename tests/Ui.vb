@@ -55,8 +55,7 @@ Public Module Ui
 
     ''' <summary>Calls a member of the object by name, private ones too.</summary>
     Public Function CallPrivate(obj As Object, name As String, ParamArray args As Object()) As Object
-        Dim m = obj.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
-        Return m.Invoke(obj, args)
+        Return obj.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(obj, args)
     End Function
 
     Public Function GetField(obj As Object, name As String) As Object

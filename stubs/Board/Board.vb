@@ -244,7 +244,7 @@ Module Board
     ''' <summary>One debug record: time in ms (4 bytes), position in % (2 bytes), state, event, next state.</summary>
     Sub Aufzeichnen(zustand As Integer, ereignis As Integer, folgezustand As Integer)
         Dim satz As New List(Of Byte)
-        satz.AddRange(Bytes(CLng(uhr.ElapsedMilliseconds), 4))
+        satz.AddRange(Bytes(uhr.ElapsedMilliseconds, 4))
         satz.AddRange(Bytes(CLng(Math.Round(pos)), 2))
         satz.Add(CByte(zustand))
         satz.Add(CByte(ereignis))

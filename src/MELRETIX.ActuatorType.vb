@@ -7,7 +7,7 @@ Partial Public Class MELRETIX
     ''' five fields jp0 to jp4 and sets their colour. A value that matches no case leaves every
     ''' label exactly as the previous call left it.
     ''' </summary>
-    Private Sub DoCases()
+    Private Sub antriebstyp_anzeigen()
         NeueJumperAuswertung = True
         ' This branch reads board version 1 with jumper codes 0 to 15. Board version 2 uses the
         ' code sets 100 to 115, 200 to 215 and 500 to 509.

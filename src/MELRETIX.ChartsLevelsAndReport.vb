@@ -324,27 +324,27 @@ Partial Public Class MELRETIX
 
     Private Sub cmd_protokoll_speichern_Click(sender As Object, e As EventArgs) Handles cmd_protokoll_speichern.Click
         Dim objExcel As Object                            'For working with XLS spreadsheets
-        Dim sheetcounter, speicher_schleife As Integer
+        Dim zeile, freie_zeile As Integer
         Dim prueferzeile As String
-        Dim vorlage_exis, gleiche_sn As Boolean
+        Dim protokoll_existiert, gleiche_sn As Boolean
         Dim cellvalue, Vorlagepfad As String
         Dim pos, antwort As Integer
         Dim objWorkbook, objWorksheet As Object
 
         objExcel = CreateObject("Excel.Application")
-        vorlage_exis = False
+        protokoll_existiert = False
         gleiche_sn = False
 
         Vorlagepfad = speicherpfad_vorlage_prüfprotokoll
         If Vorlagepfad = "" Then Vorlagepfad = AppPath() + "\Pruefprotokoll_Vorlage.xls"   'no template configured: the one beside the program
-        vorlage_exis = False
+        protokoll_existiert = False
 
         ' This records whether the target report already exists. Later steps use it to choose
         ' between opening the template or the report and between a new and an extended tester list.
-        If File.Exists(speicherpfad_ziel_prüfprotokoll + txt_pp_betriebsauftrags_nummer.Text + ".xls") Then vorlage_exis = True   'check if file already exists-->Save as
+        If File.Exists(speicherpfad_ziel_prüfprotokoll + txt_pp_betriebsauftrags_nummer.Text + ".xls") Then protokoll_existiert = True   'check if file already exists-->Save as
 
 
-        If vorlage_exis = True Then Vorlagepfad = speicherpfad_ziel_prüfprotokoll + txt_pp_betriebsauftrags_nummer.Text + ".xls"   'an existing report gets the next unit
+        If protokoll_existiert = True Then Vorlagepfad = speicherpfad_ziel_prüfprotokoll + txt_pp_betriebsauftrags_nummer.Text + ".xls"   'an existing report gets the next unit
 
         With objExcel
 
@@ -360,15 +360,15 @@ Partial Public Class MELRETIX
 
         objWorksheet.Range("E2").Value = txt_pp_betriebsauftrags_nummer.Text         'Betriebsauftrag
 
-        speicher_schleife = 9
-        ' Rows 9 to 25 hold one unit each. speicher_schleife counts the filled cells, so it points
+        freie_zeile = 9
+        ' Rows 9 to 25 hold one unit each. freie_zeile counts the filled cells, so it points
         ' at the next free row only while the filled rows have no gaps. For example, 3 filled rows
         ' give row 12, and 17 filled rows give 26, which means the sheet is full.
-        For sheetcounter = 9 To 25
-            cellvalue = objWorksheet.Cells(sheetcounter, 1).Value
+        For zeile = 9 To 25
+            cellvalue = objWorksheet.Cells(zeile, 1).Value
 
             If cellvalue = txt_pp_seriennummer.Text Then gleiche_sn = True                  'check if serielnumber already exists
-            If cellvalue <> "" Then speicher_schleife = speicher_schleife + 1                     'find next free row
+            If cellvalue <> "" Then freie_zeile = freie_zeile + 1                     'find next free row
         Next
 
         If gleiche_sn = True Then 'serielnumber already exists
@@ -389,20 +389,20 @@ Partial Public Class MELRETIX
 
         ' Data is only written while a free row is within 9 to 25. The limit must match the loop
         ' bound above.
-        If speicher_schleife < 26 Then 'saving wertepaar in next free line
+        If freie_zeile < 26 Then 'saving wertepaar in next free line
 
-            objWorksheet.Cells(speicher_schleife, 1).Value = txt_pp_seriennummer.Text                                        'Seriennummer
-            If Check0.Checked = True Then objWorksheet.Cells(speicher_schleife, 2).Value = "OK"                             'instandsetzung
-            objWorksheet.Cells(speicher_schleife, 4).Value = txt_pp_stellkraft_zu.Text                                      'stellkraft zu
-            objWorksheet.Cells(speicher_schleife, 5).Value = txt_pp_stellkraft_auf.Text                                     'stellkraft auf
-            If Check1.Checked = True Then objWorksheet.Cells(speicher_schleife, 6).Value = "OK"                            'measured stroke
-            objWorksheet.Cells(speicher_schleife, 7).Value = txt_pp_failsafe_kraft.Text                                     'failsafe-power
-            If Check2.Checked = True Then objWorksheet.Cells(speicher_schleife, 9).Value = "OK"                            'functional check
+            objWorksheet.Cells(freie_zeile, 1).Value = txt_pp_seriennummer.Text                                        'Seriennummer
+            If Check0.Checked = True Then objWorksheet.Cells(freie_zeile, 2).Value = "OK"                             'instandsetzung
+            objWorksheet.Cells(freie_zeile, 4).Value = txt_pp_stellkraft_zu.Text                                      'stellkraft zu
+            objWorksheet.Cells(freie_zeile, 5).Value = txt_pp_stellkraft_auf.Text                                     'stellkraft auf
+            If Check1.Checked = True Then objWorksheet.Cells(freie_zeile, 6).Value = "OK"                            'measured stroke
+            objWorksheet.Cells(freie_zeile, 7).Value = txt_pp_failsafe_kraft.Text                                     'failsafe-power
+            If Check2.Checked = True Then objWorksheet.Cells(freie_zeile, 9).Value = "OK"                            'functional check
 
         End If
 
 
-        If speicher_schleife >= 26 Then  'no more free line
+        If freie_zeile >= 26 Then  'no more free line
 
             If language = "english" Then MessageBox.Show("Test report is full!", "information")
             If language = "deutsch" Then MessageBox.Show("Prüfbericht ist voll!", "Information")
@@ -413,7 +413,7 @@ Partial Public Class MELRETIX
         ' Cell B27 holds the comma-separated list of testers. For a new report it is not read; the
         ' current tester alone is used as the list.
         prueferzeile = objWorksheet.Cells(27, 2).Value   'find shortcut of tester
-        If vorlage_exis = False Then prueferzeile = txt_pp_prüfer.Text              'create new name list if report is new
+        If protokoll_existiert = False Then prueferzeile = txt_pp_prüfer.Text              'create new name list if report is new
         ' InStr returns 1 when the list starts with this tester and 0 when the tester is absent. A
         ' name found later in the list (pos > 1) leaves the cell unchanged.
         pos = InStr(1, prueferzeile, txt_pp_prüfer.Text)

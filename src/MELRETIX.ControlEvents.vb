@@ -10,7 +10,7 @@ Partial Public Class MELRETIX
         Dim zeit_t As Long
         Dim weg_s As Long
         Dim state As Long               'state   Werte 0...14, 99   als Text angezeigt
-        Dim event_Renamed As Long       'event   Werte 1...18       als Text angezeigt
+        Dim ereignis As Long       'event   Werte 1...18       als Text angezeigt
         Dim next_state As Long          'state   Werte 0...14, 99   als Text angezeigt
         Dim i As Long
         Dim byte_3 As Long
@@ -76,7 +76,7 @@ Partial Public Class MELRETIX
             weg_s = byte_3 * 256 + byte_2                                   '   weg_s berechnet
 
             state = Asc(Mid(buffer_pc, i * 9 + 8, 1))                       '   state
-            event_Renamed = Asc(Mid(buffer_pc, i * 9 + 9, 1))               '   event
+            ereignis = Asc(Mid(buffer_pc, i * 9 + 9, 1))               '   event
             next_state = Asc(Mid(buffer_pc, i * 9 + 10, 1))                 '   next_state
 
             debug_line = ""
@@ -120,9 +120,9 @@ Partial Public Class MELRETIX
                     debug_line = debug_line & "Notstop "
             End Select
 
-            debug_line = debug_line & "  Ereignis: (" & Trim(Str(event_Renamed)) & ") "
+            debug_line = debug_line & "  Ereignis: (" & Trim(Str(ereignis)) & ") "
 
-            Select Case event_Renamed
+            Select Case ereignis
                 Case 1
                     debug_line = debug_line & "Goto Bottom "
                 Case 2
@@ -465,17 +465,17 @@ ByVal e As System.EventArgs) Handles txtDrehmomentUnten.TextChanged
 ByVal sender As System.Object, _
 ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
         'Wenn Zeigemodus: Es wird kein MsgBox oder anderes MsgBox angezeigt!
-        Dim bit0 As Integer
-        bit0 = 0
+        Dim lj_code As Integer
+        lj_code = 0
         ' In Zeigemodus the value is neither checked nor recoloured.
         If zeigemodus = False Then
             txtMaxWerk.ForeColor = Drawing.Color.Black
             ' 65535 is exempt from the range check and stays black.
             If Val(txtMaxWerk.Text) = 65535.0 Then Exit Sub
-            bit0 = Val(Str(txt_rx(20).Text)) + Val(Str(txt_rx(19).Text)) * 2 + Val(Str(txt_rx(18).Text)) * 4 + Val(Str(txt_rx(17).Text)) * 8
-            ' bit0 is a 4-bit value with txt_rx(17) as bit 3 and txt_rx(20) as bit 0. At bit0 = 10
+            lj_code = Val(Str(txt_rx(20).Text)) + Val(Str(txt_rx(19).Text)) * 2 + Val(Str(txt_rx(18).Text)) * 4 + Val(Str(txt_rx(17).Text)) * 8
+            ' lj_code is a 4-bit value with txt_rx(17) as bit 3 and txt_rx(20) as bit 0. At lj_code = 10
             ' (binary 1010) the allowed range is 4000 to 4800, otherwise 5000 to 5800.
-            If (bit0 = 10 And (Val(txtMaxWerk.Text) < 4000 Or Val(txtMaxWerk.Text) > 4800)) Or (bit0 <> 10 And (Val(txtMaxWerk.Text) < 5000 Or Val(txtMaxWerk.Text) > 5800)) Then
+            If (lj_code = 10 And (Val(txtMaxWerk.Text) < 4000 Or Val(txtMaxWerk.Text) > 4800)) Or (lj_code <> 10 And (Val(txtMaxWerk.Text) < 5000 Or Val(txtMaxWerk.Text) > 5800)) Then
                 ' A warning only appears for "english" or "deutsch". With any other language the
                 ' field still turns red.
                 If language = "english" Then
@@ -501,14 +501,14 @@ ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
         ByVal e As System.EventArgs) Handles txtMinWerk.TextChanged
         'Wenn Zeigemodus: Es wird kein MsgBox oder anderes MsgBox angezeigt!
 
-        Dim bit0 As Integer
-        bit0 = 0
+        Dim lj_code As Integer
+        lj_code = 0
         If zeigemodus = False Then
             txtMinWerk.ForeColor = Drawing.Color.Black
             If Val(txtMinWerk.Text) = 65535.0 Then Exit Sub
-            bit0 = Val(Str(txt_rx(20).Text)) + Val(Str(txt_rx(19).Text)) * 2 + Val(Str(txt_rx(18).Text)) * 4 + Val(Str(txt_rx(17).Text)) * 8
-            ' At bit0 = 10 the allowed range is 800 to 1600, otherwise 200 to 1000.
-            If (bit0 = 10 And (Val(txtMinWerk.Text) < 800 Or Val(txtMinWerk.Text) > 1600)) Or (bit0 <> 10 And (Val(txtMinWerk.Text) < 200 Or Val(txtMinWerk.Text) > 1000)) Then
+            lj_code = Val(Str(txt_rx(20).Text)) + Val(Str(txt_rx(19).Text)) * 2 + Val(Str(txt_rx(18).Text)) * 4 + Val(Str(txt_rx(17).Text)) * 8
+            ' At lj_code = 10 the allowed range is 800 to 1600, otherwise 200 to 1000.
+            If (lj_code = 10 And (Val(txtMinWerk.Text) < 800 Or Val(txtMinWerk.Text) > 1600)) Or (lj_code <> 10 And (Val(txtMinWerk.Text) < 200 Or Val(txtMinWerk.Text) > 1000)) Then
                 If language = "english" Then
                     Warnings.Show()
                     Warnings.Focus()
@@ -710,10 +710,10 @@ ByVal e As System.EventArgs) Handles txtMaxWerk.TextChanged
         ' change of the serial number.
         If Val(txt_rx(25).Text) = 1 Then Check1.Checked = True
         ' Check0 follows the limits of txtMinWerk_TextChanged and txtMaxWerk_TextChanged: at
-        ' bit0 = 10 800 to 1600 and 4000 to 4800, otherwise 200 to 1000 and 5000 to 5800.
-        Dim bit0 As Integer = Val(txt_rx(20).Text) + Val(txt_rx(19).Text) * 2 + Val(txt_rx(18).Text) * 4 + Val(txt_rx(17).Text) * 8
-        Dim min_unten As Integer = If(bit0 = 10, 800, 200), min_oben As Integer = If(bit0 = 10, 1600, 1000)
-        Dim max_unten As Integer = If(bit0 = 10, 4000, 5000), max_oben As Integer = If(bit0 = 10, 4800, 5800)
+        ' lj_code = 10 800 to 1600 and 4000 to 4800, otherwise 200 to 1000 and 5000 to 5800.
+        Dim lj_code As Integer = Val(txt_rx(20).Text) + Val(txt_rx(19).Text) * 2 + Val(txt_rx(18).Text) * 4 + Val(txt_rx(17).Text) * 8
+        Dim min_unten As Integer = If(lj_code = 10, 800, 200), min_oben As Integer = If(lj_code = 10, 1600, 1000)
+        Dim max_unten As Integer = If(lj_code = 10, 4000, 5000), max_oben As Integer = If(lj_code = 10, 4800, 5800)
         If Val(txtMinWerk.Text) < min_unten Or Val(txtMinWerk.Text) > min_oben Or Val(txtMaxWerk.Text) < max_unten Or Val(txtMaxWerk.Text) > max_oben Then Check0.Checked = False
         If Val(txtMinWerk.Text) >= min_unten And Val(txtMinWerk.Text) <= min_oben And Val(txtMaxWerk.Text) >= max_unten And Val(txtMaxWerk.Text) <= max_oben Then Check0.Checked = True
 

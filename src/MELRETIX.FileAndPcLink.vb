@@ -6,11 +6,11 @@ Partial Public Class MELRETIX
     'lesen aus csv
 
     Private Sub cmd_lese_file_Click(sender As System.Object, e As System.EventArgs) Handles cmd_lese_file.Click
-        Dim csv_lese_warnung As Integer
+        Dim csv_lese_antwort As Integer
 
         Dim csv_lesen As String
         Dim m As Integer
-        Dim oFdGd As OpenFileDialog = New OpenFileDialog()
+        Dim csv_dialog As OpenFileDialog = New OpenFileDialog()
         ProgressBar1.Value = 0
 
         read_txt0.Text = ""
@@ -21,32 +21,32 @@ Partial Public Class MELRETIX
         read_txt5.Text = ""
         read_txt6.Text = ""
         read_txt7.Text = ""
-        oFdGd.InitialDirectory = "c:\"
-        oFdGd.Filter = "CSV File|*.csv"
-        oFdGd.FilterIndex = 2
-        oFdGd.RestoreDirectory = True
+        csv_dialog.InitialDirectory = "c:\"
+        csv_dialog.Filter = "CSV File|*.csv"
+        csv_dialog.FilterIndex = 2
+        csv_dialog.RestoreDirectory = True
 
-        Dim sameline As Integer
+        Dim kopfzeile As Integer
 
-        If oFdGd.ShowDialog = Windows.Forms.DialogResult.OK Then
-            csv_lesepfad = oFdGd.FileName
+        If csv_dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+            csv_lesepfad = csv_dialog.FileName
             If (File.Exists(csv_lesepfad) And csv_lesepfad <> "") Then
                 Try
                     csv_lesen = My.Computer.FileSystem.ReadAllText(csv_lesepfad)
                     ' Split on CR only, so an LF stays at the start of the following line.
                     csv_lese_zeilen = Split(csv_lesen, Chr(13), -1)
                     m = csv_lese_zeilen.Length()
-                    Dim lastx As Integer
-                    For lastx = 0 To m - 1
-                        If csv_lese_zeilen(lastx).Contains("Dat") Then
-                            sameline = lastx
+                    Dim zeile As Integer
+                    For zeile = 0 To m - 1
+                        If csv_lese_zeilen(zeile).Contains("Dat") Then
+                            kopfzeile = zeile
                         End If
                     Next
-                    lastx = sameline + 1
+                    zeile = kopfzeile + 1
                     If m > 0 Then
 
-                        csv_lese_spalten_1 = Split(csv_lese_zeilen(sameline), ";", -1)
-                        csv_lese_spalten_2 = Split(csv_lese_zeilen(lastx), ";", -1)
+                        csv_lese_spalten_1 = Split(csv_lese_zeilen(kopfzeile), ";", -1)
+                        csv_lese_spalten_2 = Split(csv_lese_zeilen(zeile), ";", -1)
 
                         ' Fixed column positions. A data row with fewer than 106 columns throws
                         ' and lands in the Catch.
@@ -71,16 +71,16 @@ Partial Public Class MELRETIX
                         CSVEmpfangsVariablen(8) = Replace(CSVEmpfangsVariablen(8), " ", "")
 
                         If language = "english" Then
-                            csv_lese_warnung = MessageBox.Show("more than 1 datasets found! would you like to load the latest dataset: " + csv_lese_spalten_2(0) + " " + csv_lese_spalten_2(1) + "?", "information", MessageBoxButtons.YesNo)
+                            csv_lese_antwort = MessageBox.Show("more than 1 datasets found! would you like to load the latest dataset: " + csv_lese_spalten_2(0) + " " + csv_lese_spalten_2(1) + "?", "information", MessageBoxButtons.YesNo)
                         End If
                         If language = "deutsch" Then
-                            csv_lese_warnung = MessageBox.Show("mehr als 1 Datensatz gefunden! wollen Sie den letzten Datensatz laden: " + csv_lese_spalten_2(0) + " " + csv_lese_spalten_2(1) + "?", "Information", MessageBoxButtons.YesNo)
+                            csv_lese_antwort = MessageBox.Show("mehr als 1 Datensatz gefunden! wollen Sie den letzten Datensatz laden: " + csv_lese_spalten_2(0) + " " + csv_lese_spalten_2(1) + "?", "Information", MessageBoxButtons.YesNo)
                         End If
-                        ' If language is neither value, csv_lese_warnung stays 0. The fields are
+                        ' If language is neither value, csv_lese_antwort stays 0. The fields are
                         ' then not filled, but the match check below still runs.
-                        If csv_lese_warnung = Windows.Forms.DialogResult.No Then
+                        If csv_lese_antwort = Windows.Forms.DialogResult.No Then
                             Exit Sub
-                        ElseIf csv_lese_warnung = Windows.Forms.DialogResult.Yes Then
+                        ElseIf csv_lese_antwort = Windows.Forms.DialogResult.Yes Then
                             read_txt0.Text = CSVEmpfangsVariablen(1)
                             read_txt1.Text = CSVEmpfangsVariablen(2)
                             read_txt2.Text = CSVEmpfangsVariablen(3)

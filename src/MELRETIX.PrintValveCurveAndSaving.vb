@@ -229,21 +229,21 @@ Partial Public Class MELRETIX
                 temp_text = temp_text + Chr(13) + Chr(10) + drucken_beginnt_mit_freiraum + "-----------" & " Drehmoment ----------------" + Chr(13) + Chr(10)
             End If
 
-            Dim nicht_aus As String
-            Dim nicht_ein As String
+            Dim hold_min_text As String
+            Dim hold_max_text As String
 
-            nicht_aus = txt_drehmo_min_hold.Text
-            nicht_ein = txt_drehmo_max_hold.Text
+            hold_min_text = txt_drehmo_min_hold.Text
+            hold_max_text = txt_drehmo_max_hold.Text
             ' An empty hold field is printed as "/" so the line never ends in a bare "=".
             If txt_drehmo_min_hold.Text = "" Then
-                nicht_aus = "/"
+                hold_min_text = "/"
             End If
             If txt_drehmo_max_hold.Text = "" Then
-                nicht_ein = "/"
+                hold_max_text = "/"
             End If
 
-            temp_text = temp_text + drucken_beginnt_mit_freiraum + CSV_Var_Name(115) + " = " + nicht_aus + Chr(13) + Chr(10)
-            temp_text = temp_text + drucken_beginnt_mit_freiraum + CSV_Var_Name(116) + " = " + nicht_ein + Chr(13) + Chr(10)
+            temp_text = temp_text + drucken_beginnt_mit_freiraum + CSV_Var_Name(115) + " = " + hold_min_text + Chr(13) + Chr(10)
+            temp_text = temp_text + drucken_beginnt_mit_freiraum + CSV_Var_Name(116) + " = " + hold_max_text + Chr(13) + Chr(10)
 
 
             ' The document is attached before ShowDialog so the chosen printer settings apply to
@@ -363,7 +363,7 @@ err_abort:
 
 #End Region
 
-    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub MELRETIX_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         ' Die Einstellungen werden gespeichert
         My.Settings.DefaultPort = txtPcPort.Text

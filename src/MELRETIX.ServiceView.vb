@@ -268,7 +268,7 @@ Partial Public Class MELRETIX
             End If
         End If
 
-        ' Cleared before DoCases, so whatever text these hold at the SR check further down was set
+        ' Cleared before antriebstyp_anzeigen, so whatever text these hold at the SR check further down was set
         ' during this tick.
         jp0.Text = ""
         jp1.Text = ""
@@ -364,7 +364,7 @@ Partial Public Class MELRETIX
             PictureBox_board_lj_1_close.Visible = ((lj_state2 And 8) > 0)
             PictureBox_board_lj_1_open.Visible = Not PictureBox_board_lj_1_close.Visible
         End If
-        DoCases()
+        antriebstyp_anzeigen()
 
         ' The diagrams are redrawn only once txt_rx(87) has text.
         If txt_rx(87).Text <> "" Then

@@ -28,7 +28,7 @@ Partial Public Class MELRETIX
         com_enable = True
         SerialPortEvents.Watch(MSCommPC)
 
-        ' Einstellungen lesen, die Form1_FormClosing gespeichert hat
+        ' Einstellungen lesen, die MELRETIX_FormClosing gespeichert hat
         txtPcPort.Text = My.Settings.DefaultPort
         DefaultPort = Val(My.Settings.DefaultPort)
         MSCommPC.PortName = "COM" & txtPcPort.Text

@@ -66,8 +66,8 @@ Partial Public Class MELRETIX
                     If Not MSCommPC.IsOpen And Not Val(txt_com_torque_port.Text) = Val(txtPcPort.Text) Then
                         MSCommPC.Open()
                     End If
-                    timer_1_counter = 0
-                    ' This handler never writes to the port itself. It only zeroes timer_1_counter
+                    timer_übertragen_counter = 0
+                    ' This handler never writes to the port itself. It only zeroes timer_übertragen_counter
                     ' and enables Timer_Übertragen.
                     Timer_Übertragen.Enabled = True
                 Else

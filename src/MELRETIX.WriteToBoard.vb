@@ -25,13 +25,13 @@ Partial Public Class MELRETIX
         Else
             ' com_enable stays False from the first tick until step five.
             com_enable = False
-            If timer_1_counter = 1 Then
+            If timer_übertragen_counter = 1 Then
                 MSCommPC.Write("DR_O=" & txtDrehmomentOben.Text & vbCr)
             End If
-            If timer_1_counter = 2 Then
+            If timer_übertragen_counter = 2 Then
                 MSCommPC.Write("DR_U=" & txtDrehmomentUnten.Text & vbCr)
             End If
-            If timer_1_counter = 3 Then
+            If timer_übertragen_counter = 3 Then
                 ' sec_level is an Integer compared with the string "4". Level 4 types the serial
                 ' number freely; every other level takes it from the list, so an entry must be
                 ' selected there.
@@ -43,7 +43,7 @@ Partial Public Class MELRETIX
                 End If
 
             End If
-            If timer_1_counter = 4 Then
+            If timer_übertragen_counter = 4 Then
                 ' The device receives the list index, not the item text, so the order of the
                 ' softswitch entries must stay as it is.
                 MSCommPC.Write("SO_F=" & comboxSoftwareSchalter.SelectedIndex & vbCr)
@@ -51,14 +51,14 @@ Partial Public Class MELRETIX
 
             ' Step five sends nothing; it ends the sequence, sets com_enable back and starts the
             ' follow-up timer.
-            If timer_1_counter = 5 Then
+            If timer_übertragen_counter = 5 Then
                 Timer_Übertragen.Enabled = False
                 com_enable = True
                 Timer_enable_write_to_file.Enabled = True
             End If
             ' The counter is never reset here, so it must be set back before the timer is enabled
             ' again; past 5 no step matches and the timer never stops itself.
-            timer_1_counter = timer_1_counter + 1
+            timer_übertragen_counter = timer_übertragen_counter + 1
         End If
 
     End Sub

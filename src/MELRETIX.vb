@@ -102,7 +102,7 @@ Partial Public Class MELRETIX
     ''' arithmetic, so a counter that keeps counting past 2,147,483,647 throws an OverflowException
     ''' instead of wrapping to a negative value.
     ''' </summary>
-    Private timer_1_counter As Integer
+    Private timer_übertragen_counter As Integer
     Private timer_set_vk_counter As Integer
     Private timer_write_dataset_counter As Integer
     Private timer_flash_programming_counter As Integer

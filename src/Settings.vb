@@ -14,9 +14,9 @@ Public Class Settings
                 If MELRETIX.MSCommPC.IsOpen Then
                     MELRETIX.MSCommPC.Close()
                 End If
-                ' Failures from PortName or Open jump to L0, after txtPcPort already holds the new
+                ' Failures from PortName or Open jump to Error_, after txtPcPort already holds the new
                 ' number.
-                On Error GoTo L0
+                On Error GoTo Error_
                 MELRETIX.MSCommPC.PortName = "COM" & MELRETIX.txtPcPort.Text
                 MELRETIX.MSCommPC.Open()
             End If
@@ -28,12 +28,12 @@ Public Class Settings
                 If MELRETIX_Pruefung.MSCommTorque.IsOpen Then
                     MELRETIX_Pruefung.MSCommTorque.Close()
                 End If
-                On Error GoTo L0
+                On Error GoTo Error_
                 MELRETIX_Pruefung.SetComportKraftMessDose(MELRETIX.DefaultPort_Torque)
                 MELRETIX_Pruefung.MSCommTorque.Open()
                 MELRETIX.txt_com_torque_port.BackColor = System.Drawing.SystemColors.MenuBar
             End If
-L0:
+Error_:
             ' Codes 8005 and 5 both show the same busy-port message.
             If Err.Number = 8005 Then
                 MsgBox("Port already open or used by another application. Please disconnect and try again!", MsgBoxStyle.Information)

@@ -491,7 +491,7 @@ Partial Public Class MELRETIX_Pruefung
     End Sub
 
 
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles DelayTimer.Tick
+    Private Sub DelayTimer_Tick(sender As Object, e As EventArgs) Handles DelayTimer.Tick
         TimerFlag = True
     End Sub
 

@@ -74,24 +74,24 @@ Partial Public Class MELRETIX_Pruefung
 
     ''' <summary>
     ''' Returns 1 once the drive's actual value has settled on the setpoint. Returns 0 if the
-    ''' setpoint cannot be sent, on abort, or once Timer1_Timeout passes 400.
+    ''' setpoint cannot be sent, on abort, or once IstWertTimer_Timeout passes 400.
     ''' </summary>
     Public Function SendeDigitalenSollwertUndWarte(wert As Long) As Long
-        Dim X As Long
+        Dim SollwertGesendet As Long
 
         ' Both counters are reset before the timer is enabled, so a count left over from an
         ' earlier call cannot shorten this wait.
-        Timer1_Timeout = 0
-        Timer1_counter = 0
+        IstWertTimer_Timeout = 0
+        IstWertTimer_counter = 0
         IstWertTimer.Enabled = True
 
         SendeDigitalenSollwertUndWarte = 0
 
         ' A result of 0 means the setpoint was not accepted. The overlay is not shown in that
         ' case.
-        X = MELRETIX.MELRETIX_Set_Sollwert(wert)
+        SollwertGesendet = MELRETIX.MELRETIX_Set_Sollwert(wert)
 
-        If X = 0 Then
+        If SollwertGesendet = 0 Then
             IstWertTimer.Enabled = False
             Exit Function
         End If
@@ -108,18 +108,18 @@ Partial Public Class MELRETIX_Pruefung
 
             Application.DoEvents()
 
-            If Timer1_Timeout > 400 Then
+            If IstWertTimer_Timeout > 400 Then
                 BitteWarten.Visible = False
                 IstWertTimer.Enabled = False
                 SendeDigitalenSollwertUndWarte = 0
                 Exit Function
             End If
 
-            Dim X2 As Long
-            X2 = Timer1_counter
-            ' Blocks until Timer1_counter has advanced at least one step, so the actual value is
+            Dim ZaehlerStart As Long
+            ZaehlerStart = IstWertTimer_counter
+            ' Blocks until IstWertTimer_counter has advanced at least one step, so the actual value is
             ' read once per timer step rather than as fast as the loop spins.
-            Do While (Timer1_counter - X2) < 1
+            Do While (IstWertTimer_counter - ZaehlerStart) < 1
 
                 Application.DoEvents()
             Loop
@@ -130,9 +130,9 @@ Partial Public Class MELRETIX_Pruefung
             ' 499 to 501 keep the count and 502 sets it back to zero. Success needs 12 settled
             ' samples in a row.
             If Math.Abs(IstWert - wert) > 1 Then
-                Timer1_counter = 0
+                IstWertTimer_counter = 0
             End If
-        Loop While Timer1_counter < 12
+        Loop While IstWertTimer_counter < 12
 
         IstWertTimer.Enabled = False
         BitteWarten.Visible = False

@@ -245,7 +245,7 @@ Partial Public Class MELRETIX_Pruefung
     Private Function Kraftmessung_bei_fahrt_nach_oben() As Long
         Dim Wert As Double
         Dim RMPos As Long
-        Dim NotEqualCounter As Long
+        Dim EqualCounter As Long
 
         ClearAbbruchFlag()
         Kraftmessung_bei_fahrt_nach_oben = 0
@@ -267,7 +267,7 @@ Partial Public Class MELRETIX_Pruefung
 
         PleaseWait("Fahrt gegen Kraft (100%)")
 
-        NotEqualCounter = 0
+        EqualCounter = 0
         Timer100ms = 0
 
         RMPos = My.Forms.MELRETIX.MELRETIX_Get_Istwert()
@@ -305,16 +305,16 @@ Partial Public Class MELRETIX_Pruefung
                 Info("Kommunikationsfehler", "Stellantrieb")
                 Exit Function
             End If
-            NotEqualCounter = NotEqualCounter + 1
+            EqualCounter = EqualCounter + 1
             ' The drive counts as stalled against the load once five reads in a row each differ
             ' from the one before by at most 1. Any larger jump sets the counter back to zero.
             ' Example: positions 40, 45, 46, 46, 47, 47, 47 finish after the fifth read following
             ' 45.
             If Math.Abs(RMPos - LastPos) > 1 Then
-                NotEqualCounter = 0
+                EqualCounter = 0
             End If
 
-        Loop Until NotEqualCounter >= 5
+        Loop Until EqualCounter >= 5
         PleaseWaitOff()
         Kraftmessung_bei_fahrt_nach_oben = 1
 
@@ -326,7 +326,7 @@ Partial Public Class MELRETIX_Pruefung
     Private Function Kraftmessung_bei_fahrt_nach_unten() As Long
         Dim Wert As Double
         Dim RMPos As Long
-        Dim NotEqualCounter As Long
+        Dim EqualCounter As Long
         Dim LastPos As Long
         ClearAbbruchFlag()
         Kraftmessung_bei_fahrt_nach_unten = 0
@@ -347,7 +347,7 @@ Partial Public Class MELRETIX_Pruefung
 
 
         PleaseWait("Fahrt gegen Kraft (0%)")
-        NotEqualCounter = 0
+        EqualCounter = 0
         Timer100ms = 0
 
         RMPos = My.Forms.MELRETIX.MELRETIX_Get_Istwert()
@@ -380,13 +380,13 @@ Partial Public Class MELRETIX_Pruefung
                 Info("Kommunikationsfehler", "Stellantrieb")
                 Exit Function
             End If
-            NotEqualCounter = NotEqualCounter + 1
+            EqualCounter = EqualCounter + 1
             ' Same stall rule as the upward run: five reads in a row, each within 1 of the one
             ' before, end the loop. The force shown last is the one calibration uses.
             If Math.Abs(RMPos - LastPos) > 1 Then
-                NotEqualCounter = 0
+                EqualCounter = 0
             End If
-        Loop Until NotEqualCounter >= 5
+        Loop Until EqualCounter >= 5
         PleaseWaitOff()
         Kraftmessung_bei_fahrt_nach_unten = 1
     End Function
@@ -551,8 +551,8 @@ Partial Public Class MELRETIX_Pruefung
         KraftMessTimerCount = KraftMessTimerCount + 1
     End Sub
     Private Sub IstWertTimer_Tick(sender As Object, e As EventArgs) Handles IstWertTimer.Tick
-        Timer1_counter = Timer1_counter + 1
-        Timer1_Timeout = Timer1_Timeout + 1
+        IstWertTimer_counter = IstWertTimer_counter + 1
+        IstWertTimer_Timeout = IstWertTimer_Timeout + 1
     End Sub
     Private Sub Stromwert_MinusMinus()
         Dim Stromwert As Double
@@ -799,13 +799,12 @@ Partial Public Class MELRETIX_Pruefung
         End If
     End Sub
     Public Function WarteBisAntriebSteht()
-        Dim AlteKraft As Long
-        Dim AktuelleKraft As Long
+        Dim AltePosition As Long
+        Dim AktuellePosition As Long
         Dim AktuelleSchwingung As Long
 
         WarteBisAntriebSteht = 0
-        ' The names say Kraft, but the value read is the actuator position from MELRETIX_Get_Istwert.
-        AlteKraft = My.Forms.MELRETIX.MELRETIX_Get_Istwert()
+        AltePosition = My.Forms.MELRETIX.MELRETIX_Get_Istwert()
         Timer100ms = 0
         ' Fixed wait of 20 timer ticks before the first comparison, so movement can begin.
         Do
@@ -818,15 +817,15 @@ Partial Public Class MELRETIX_Pruefung
                 Application.DoEvents()
             Loop Until (Timer100ms >= 20)
 
-            AktuelleKraft = My.Forms.MELRETIX.MELRETIX_Get_Istwert()
+            AktuellePosition = My.Forms.MELRETIX.MELRETIX_Get_Istwert()
 
             ' A change of less than 5 between two reads counts as standing still. After 60 rounds
             ' without that, the function still returns 1. Only an abort returns 0.
-            If Math.Abs(AktuelleKraft - AlteKraft) < 5 Then
+            If Math.Abs(AktuellePosition - AltePosition) < 5 Then
                 WarteBisAntriebSteht = 1
                 Exit Function
             End If
-            AlteKraft = AktuelleKraft
+            AltePosition = AktuellePosition
             If AbbruchFlag Then
                 Exit Function
             End If

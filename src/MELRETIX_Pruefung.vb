@@ -55,8 +55,8 @@ Partial Public Class MELRETIX_Pruefung
     ''' <summary>
     ''' Class-level Dim fields are Private and start at 0 or False.
     ''' </summary>
-    Dim Timer1_Timeout As Long
-    Dim Timer1_counter As Long
+    Dim IstWertTimer_Timeout As Long
+    Dim IstWertTimer_counter As Long
     Dim KraftMessTimerCount As Long
     Dim Timer1_aktiv As Boolean
     Const BEWEGUNG_TIMEOUT_SEKUNDEN As Integer = 100

@@ -20,7 +20,7 @@ Public Class CsvTests
     End Sub
 
     <Fact>
-    Public Sub WriteToFile_IsReadBackByReadFromCsv()
+    Public Sub WriteToFile_IsReadBackByReadFile()
         Run(Sub()
                 Dim f = StartTests.Fenster()
                 Dim pfad = Ordner()

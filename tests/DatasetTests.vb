@@ -127,7 +127,7 @@ Public Class DatasetTests
                     Assert.Equal("77", Rx(f)(87).Text)
                     Assert.True(Gesetzt(f.pb_show_1_close))
                     Assert.False(Gesetzt(f.pb_show_2_close))
-                    Assert.Equal(77, f.diag0.Series("position valve stem").Points(0).Value)
+                    Assert.Equal(77, f.diag0.Series("position valve stem").Points(0).YValues(0))
                     CallPrivate(f, "Timer_sec_level_Tick", f, EventArgs.Empty)
                     Assert.Equal("show mode    file: 333.csv", f.lbl_verbunden_0.Text)
                     Assert.Equal(Color.Magenta, Rx(f)(5).ForeColor)

@@ -16,8 +16,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class DataPoint
-        Public Property Label As String
-        Public Property Value As Double
+        Public Property AxisLabel As String
+        Public Property YValues As Double()
     End Class
 
     Public Class DataPointCollection
@@ -25,7 +25,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Friend Owner As Chart
 
         Public Sub AddXY(x As Object, y As Object)
-            Add(New DataPoint With {.Label = CStr(x), .Value = CDbl(y)})
+            Add(New DataPoint With {.AxisLabel = CStr(x), .YValues = {CDbl(y)}})
             If Owner IsNot Nothing Then Owner.Invalidate()
         End Sub
 
@@ -109,7 +109,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim top As Double = 1
             For Each s As Series In Series
                 For Each p As DataPoint In s.Points
-                    If p.Value > top Then top = p.Value
+                    If p.YValues(0) > top Then top = p.YValues(0)
                 Next
             Next
             Using f As New Font("Arial", 7)
@@ -123,7 +123,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     Using b As New SolidBrush(s.Color), pen As New Pen(s.Color, 2)
                         For i As Integer = 0 To n - 1
                             Dim p As DataPoint = s.Points(i)
-                            Dim h As Single = CSng(Math.Max(0, p.Value) / top * plot.Height)
+                            Dim h As Single = CSng(Math.Max(0, p.YValues(0)) / top * plot.Height)
                             Dim x As Single = plot.X + i * w
                             If s.ChartType = SeriesChartType.Line Then
                                 Dim pt As New PointF(x + w / 2, plot.Bottom - h)
@@ -132,7 +132,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                             Else
                                 g.FillRectangle(b, x + w * 0.15F, plot.Bottom - h, w * 0.7F, h)
                             End If
-                            g.DrawString(p.Label, f, Brushes.Black, x, plot.Bottom + 2)
+                            g.DrawString(p.AxisLabel, f, Brushes.Black, x, plot.Bottom + 2)
                         Next
                     End Using
                 Next

@@ -217,9 +217,6 @@ Partial Public Class MELRETIX
 
 #Region "form events"
 
-    ''' <summary>
-    ''' End stops the whole application at once, without running any further closing code.
-    ''' </summary>
     Private Sub Form_QueryUnload(ByVal cancel As Integer, ByVal unloadmode As Integer)
         End
     End Sub

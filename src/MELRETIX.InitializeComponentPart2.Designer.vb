@@ -1,4 +1,4 @@
-Partial Public Class MELRETIX 'hauptklasse
+Partial Public Class MELRETIX
     Inherits System.Windows.Forms.Form
 
 

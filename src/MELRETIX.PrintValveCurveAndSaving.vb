@@ -6,8 +6,6 @@ Partial Public Class MELRETIX
     'UserForm überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally block makes sure MyBase.Dispose runs even if disposing the components
-        ' throws.
         Try
             If disposing Then
                 If Not (components Is Nothing) Then
@@ -391,7 +389,7 @@ err_abort:
         ' Worked example: highversion 1 and lowversion 45 give 45 \ 100 = 0 and 45 Mod 100 = 45,
         ' so version_printable is "V1.0.45". Trim removes the leading space that Str() adds.
         highversion = 1
-        lowversion = Val("45")
+        lowversion = Val(Versionsnummer)
         lastpart = lowversion \ 100
         lastpart_after_dot = lowversion Mod 100
         Dim version_printable As String

@@ -3,9 +3,6 @@ Partial Public Class MELRETIX_Pruefung
 
     'Wird vom Windows Form-Designer benötigt.
 
-    ''' <summary>
-    ''' VB arrays take the upper bound, so each array holds 10001 entries, indices 0 to 10000.
-    ''' </summary>
     Private Betriebsauftragsnummer_array(10000) As Long
     Private Seriennummer_array(10000) As Long
     Private Artikelnummer_array(10000) As Long
@@ -20,7 +17,6 @@ Partial Public Class MELRETIX_Pruefung
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Finally runs the base Dispose even if freeing the components throws.
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -48,13 +48,7 @@ Partial Public Class MELRETIX_Pruefung
 
     Public rx_drehmoment_internal As String
     Public rx_drehmoment As String
-    ''' <summary>
-    ''' IstWert is a Long, so the actual reading it holds is a whole number.
-    ''' </summary>
     Public IstWert As Long
-    ''' <summary>
-    ''' Class-level Dim fields are Private and start at 0 or False.
-    ''' </summary>
     Dim IstWertTimer_Timeout As Long
     Dim IstWertTimer_counter As Long
     Dim KraftMessTimerCount As Long
@@ -62,22 +56,11 @@ Partial Public Class MELRETIX_Pruefung
     Const BEWEGUNG_TIMEOUT_SEKUNDEN As Integer = 100
     Public Comport_Kraftmessdose As Long
     Public Comport_Steuerbox As Long
-    ''' <summary>
-    ''' In a VB declaration list, every name without its own type takes the type named at the end,
-    ''' so all seven paths are String.
-    ''' </summary>
     Public Path_Kundendaten, Path_eks_datei, Path_Pruefdatensaetze, Path_Erzeugte_Datensaetze, Path_Auftraege_Fileserver, Path_Locked_File, Path_EKS_schon_bearbeitet As String
     Public Path_Pruefauftraege_Aktiv, Path_Pruefauftraege_Fertig As String
     Public Path_Pruefauftrag_Lokal As String
     Public Path_Pruefdatensaetze_Lokal As String
-    ''' <summary>
-    ''' Both values are Long, so the percentages hold whole numbers only and any fractional value is
-    ''' lost on assignment.
-    ''' </summary>
     Public Mittelwert_50Prozent, Kraft_Toleranz_Prozent As Long
-    ''' <summary>
-    ''' All three force limits are Double, unlike the Long percentage fields.
-    ''' </summary>
     Public Min_Force, Ziel_Force, Max_Force As Double
     Public Einlaufen_Anzahl As Long
     Public StromIncrementSmall As Double
@@ -85,15 +68,9 @@ Partial Public Class MELRETIX_Pruefung
     Public StromMinwert As Double
     Public StromMaxwert As Double
     Dim Timer100ms As Long
-    ''' <summary>
-    ''' AbbruchFlag and OKFlag both start as False.
-    ''' </summary>
     Dim AbbruchFlag As Boolean
     Dim OKFlag As Boolean
 
-    ''' <summary>
-    ''' This starts as False each time the form is created.
-    ''' </summary>
     Dim ProtokollWurdeGespeichert As Boolean
     Public MinWertFehler As Boolean
     Public MaxWertFehler As Boolean

@@ -45,7 +45,7 @@ Partial Public Class MELRETIX
         txt_soft_schalter.Text = txt_rx(39).Text
 
         ' At sec_level "4" the serial number field is not overwritten from the device.
-        If sec_level <> "4" Then txt_serialnumber.Text = txt_rx(45).Text
+        If sec_level <> 4 Then txt_serialnumber.Text = txt_rx(45).Text
 
         ' Text other than "0" or "1" leaves the background unchanged.
         If rx10.Text = "0" Then
@@ -474,7 +474,7 @@ Partial Public Class MELRETIX
         ' The string "0" is converted to a number, so " 0" or "00" also match. txt_rx(9) is read
         ' even on board 1, where its field is hidden. Values other than 0 or 1 leave the curve
         ' controls as they were.
-        If Val(txt_rx(9).Text) = "0" Then
+        If Val(txt_rx(9).Text) = 0 Then
             Shape_vk0.Left = 62
             txt_dip10_vk.Left = 68
             txt_dip10_vk.Text = "0"
@@ -496,7 +496,7 @@ Partial Public Class MELRETIX
             vk_set10.Enabled = False
 
         End If
-        If Val(txt_rx(9).Text) = "1" Then
+        If Val(txt_rx(9).Text) = 1 Then
             Shape_vk0.Left = 95
             txt_dip10_vk.Left = 61
             txt_dip10_vk.Text = "1"

@@ -32,13 +32,12 @@ Partial Public Class MELRETIX
                 MSCommPC.Write("DR_U=" & txtDrehmomentUnten.Text & vbCr)
             End If
             If timer_übertragen_counter = 3 Then
-                ' sec_level is an Integer compared with the string "4". Level 4 types the serial
-                ' number freely; every other level takes it from the list, so an entry must be
-                ' selected there.
-                If (sec_level <> "4") Then
+                ' Level 4 types the serial number freely; every other level takes it from the list,
+                ' so an entry must be selected there.
+                If (sec_level <> 4) Then
                     MSCommPC.Write("SE_N=" & cmb_seriennummer_liste.Items(cmb_seriennummer_liste.SelectedIndex) & vbCr)
                 End If
-                If sec_level = "4" Then
+                If sec_level = 4 Then
                     MSCommPC.Write("SE_N=" & txt_serialnumber.Text & vbCr)
                 End If
 

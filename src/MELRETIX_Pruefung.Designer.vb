@@ -628,7 +628,7 @@ Partial Class MELRETIX_Pruefung
         Me.PrüfdatensatzNummer.Location = New System.Drawing.Point(11, 235)
         Me.PrüfdatensatzNummer.Name = "PrüfdatensatzNummer"
         Me.PrüfdatensatzNummer.Size = New System.Drawing.Size(318, 27)
-        Me.PrüfdatensatzNummer.TabIndex = BEWEGUNG_TIMEOUT_SEKUNDEN
+        Me.PrüfdatensatzNummer.TabIndex = 100
         '
         'Label47
         '

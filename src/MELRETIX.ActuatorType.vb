@@ -1,5 +1,4 @@
 Partial Public Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Shows on the form the actuator model matching the board version in txt_rx(100) and the

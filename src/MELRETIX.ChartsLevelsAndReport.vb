@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class MELRETIX
-    Inherits Form
 
 
     Private Sub diagramm_1_fuellen()

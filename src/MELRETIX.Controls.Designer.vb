@@ -1,5 +1,4 @@
 Partial Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents PictureBox_board_lj_3_open As PictureBox
     Friend WithEvents Label109 As Label

@@ -1,5 +1,4 @@
 Partial Public Class MELRETIX
-	Inherits Form
 
 	''' <summary>
 	''' Switches every hint to English. It empties all 500 German ToolTip components, then attaches

@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
     'lesen aus csv
 

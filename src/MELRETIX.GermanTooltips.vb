@@ -1,5 +1,4 @@
 Partial Public Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Switches the help texts to German by hiding all English tooltips and giving each control a

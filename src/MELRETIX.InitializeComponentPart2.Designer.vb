@@ -1,5 +1,4 @@
 Partial Public Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
 
 

@@ -1,5 +1,4 @@
 Partial Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
     'REQUIRED BY THE WINDOWS FORM DESIGNER
     'It can be modified using the Windows Form Designer.  

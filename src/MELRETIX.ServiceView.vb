@@ -1,5 +1,4 @@
 Partial Public Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Refreshes the service view from the txt_rx fields on every tick and marks the values red

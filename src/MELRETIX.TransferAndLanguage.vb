@@ -1,5 +1,4 @@
 Partial Public Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
     'decimal text to decimal value conversion function
     'string in which the decimal separator is „.“

@@ -1,5 +1,4 @@
 Partial Public Class MELRETIX
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Sends the upper and lower torque limit, the serial number and the softswitch, one command

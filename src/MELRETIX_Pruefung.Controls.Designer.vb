@@ -1,5 +1,4 @@
 Partial Class MELRETIX_Pruefung
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Grau As Label
     Friend WithEvents Grün As Label

@@ -1,5 +1,4 @@
 Partial Public Class MELRETIX_Pruefung
-    Inherits System.Windows.Forms.Form
 
     'Wird vom Windows Form-Designer benötigt.
 

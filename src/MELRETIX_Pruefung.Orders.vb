@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class MELRETIX_Pruefung
-    Inherits System.Windows.Forms.Form
 
     ' Variablen definieren
 

@@ -2,7 +2,6 @@ Imports System.IO.Ports
 Imports System.IO
 
 Partial Public Class MELRETIX_Pruefung
-    Inherits System.Windows.Forms.Form
 
     Public Sub ShowTestForm()
         Me.Show()

@@ -1,6 +1,5 @@
 Imports System.IO
 Partial Public Class MELRETIX_Pruefung
-    Inherits System.Windows.Forms.Form
 
     Private Function Init() As Long
         ' Comports der verschiedenen Geräte
